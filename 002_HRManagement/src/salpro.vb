@@ -1,0 +1,2 @@
+Partial Class salpro
+End Class
