@@ -575,7 +575,7 @@ Partial Public Class MDIParent1
     End Sub
 
     Private Sub SalaryProcessingToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
-        Dim newMDIChild As New SalSearch
+        Dim newMDIChild As New SalaryProcessing
         'Specify that 'Me', the MDIParent1 instance, is the MDI parent.
         newMDIChild.MdiParent = Me
 
@@ -695,7 +695,7 @@ Partial Public Class MDIParent1
     End Sub
 
     Private Sub SalarySearchToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
-        Dim newMDIChild As New SalSearch
+        Dim newMDIChild As New SalaryProcessing
         'Specify that 'Me', the MDIParent1 instance, is the MDI parent.
         newMDIChild.MdiParent = Me
 

@@ -2,11 +2,6 @@ Partial Public Class MDIParent1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Auto-implemented property with its own backing store. Setting it does not change tempvalue,
-    ''' so the update and the child forms will not see a value written here.
-    ''' </summary>
-    Public Property form1TextBoxValue() As String
-    ''' <summary>
     ''' Runs the same update as Button1_Click but leaves Timer5 and Panel1 as they are. Keep the two
     ''' SQL strings identical if either changes.
     ''' </summary>
@@ -106,8 +101,8 @@ Partial Public Class MDIParent1
 
 
     Private Sub SalaryBatchProcessToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ' BatchPross is also opened by SalaryBatchProcessingToolStripMenuItem_Click.
-        Dim obj As New BatchPross
+        ' Salary_Processing is also opened by SalaryBatchProcessingToolStripMenuItem_Click.
+        Dim obj As New Salary_Processing
         obj.MdiParent = Me
         obj.Show()
     End Sub
@@ -240,14 +235,14 @@ Partial Public Class MDIParent1
     End Sub
 
     Private Sub ToolStripMenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem16.Click
-        Dim obj As New SalSearch
+        Dim obj As New SalaryProcessing
         obj.MdiParent = Me
         obj.Show()
     End Sub
 
     Private Sub SalaryBatchProcessingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalaryBatchProcessingToolStripMenuItem.Click
         ' Same form as SalaryBatchProcessToolStripMenuItem_Click.
-        Dim obj As New BatchPross
+        Dim obj As New Salary_Processing
         obj.MdiParent = Me
         obj.Show()
     End Sub

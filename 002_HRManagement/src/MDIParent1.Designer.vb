@@ -49,4 +49,8 @@ Partial Class MDIParent1
     Friend WithEvents PerformanceReportingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PolicyManualToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+
+    ' PLACEHOLDER: the start issue writes the designer code.
+    Private Sub InitializeComponent()
+    End Sub
 End Class

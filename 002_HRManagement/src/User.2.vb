@@ -39,6 +39,12 @@ Partial Public Class User
     Friend WithEvents btnDelCos As System.Windows.Forms.Button
     Friend WithEvents btnAddCos As System.Windows.Forms.Button
 
+    ' Earnings summed by TextBox18_GotFocus, the last key pressed in TextBox1, and the memo list's
+    ' binding manager.
+    Dim a, b, c, f, g As Integer
+    Dim d As Integer
+    Dim bm As System.Windows.Forms.BindingManagerBase
+
     Private Sub TextBox7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox7.TextChanged
 
     End Sub

@@ -1,0 +1,4 @@
+' PLACEHOLDER: replaced by its own issue.
+Public Class Attendance_Setting
+    Inherits System.Windows.Forms.Form
+End Class
