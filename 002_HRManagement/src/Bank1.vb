@@ -1,4 +1,7 @@
-' PLACEHOLDER: replaced by its own issue.
 Public Class Bank1
-    Inherits System.Windows.Forms.Form
+    Inherits ListMaster
+
+    Public Sub New()
+        MyBase.New("BankMaster", "BankName", "Bank")
+    End Sub
 End Class

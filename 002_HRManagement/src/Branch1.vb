@@ -1,4 +1,7 @@
-' PLACEHOLDER: replaced by its own issue.
 Public Class Branch1
-    Inherits System.Windows.Forms.Form
+    Inherits ListMaster
+
+    Public Sub New()
+        MyBase.New("B_Name", "Branch", "Branch")
+    End Sub
 End Class

@@ -1,4 +1,7 @@
-' PLACEHOLDER: replaced by its own issue.
 Public Class Department1
-    Inherits System.Windows.Forms.Form
+    Inherits ListMaster
+
+    Public Sub New()
+        MyBase.New("Department", "Department", "Department")
+    End Sub
 End Class

@@ -1,4 +1,7 @@
-' PLACEHOLDER: replaced by its own issue.
 Public Class Document
-    Inherits System.Windows.Forms.Form
+    Inherits ListMaster
+
+    Public Sub New()
+        MyBase.New("Document", "Document", "Document")
+    End Sub
 End Class

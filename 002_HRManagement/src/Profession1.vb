@@ -1,4 +1,7 @@
-' PLACEHOLDER: replaced by its own issue.
 Public Class Profession1
-    Inherits System.Windows.Forms.Form
+    Inherits ListMaster
+
+    Public Sub New()
+        MyBase.New("Prof", "Profession", "Profession")
+    End Sub
 End Class

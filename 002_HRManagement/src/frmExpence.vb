@@ -1,4 +1,7 @@
-' PLACEHOLDER: replaced by its own issue.
 Public Class frmExpence
-    Inherits System.Windows.Forms.Form
+    Inherits ListMaster
+
+    Public Sub New()
+        MyBase.New("CosExpences", "Expences", "Expense")
+    End Sub
 End Class
