@@ -164,9 +164,7 @@ Namespace Global.SoftwareLocker
             Try
                 Dim data As Byte() = File.ReadAllBytes(LocalPath(path))
                 Dim parts As String() = Encoding.UTF8.GetString(Transform(data, False)).Split("|"c)
-                If parts.Length = 3 AndAlso parts(0) = mIdentifier Then
-                    Dim ticks As Long = CLng(parts(1))
-                    Dim runs As Integer = CInt(parts(2))
+                If parts.Length = 3 AndAlso parts(0) = mIdentifier AndAlso IsNumeric(parts(1)) AndAlso IsNumeric(parts(2)) Then
                     Return parts
                 End If
             Catch ex As Exception
