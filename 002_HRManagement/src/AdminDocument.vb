@@ -84,7 +84,7 @@ Public Class AdminDocument
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         If Conn.State = ConnectionState.Open Then Conn.Close()
         Dim cmd As New OleDbCommand
@@ -173,7 +173,7 @@ Public Class AdminDocument
         End Set
     End Property
 
-    Private Sub ComboBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.TextChanged
 
         If Conn.State = ConnectionState.Open Then Conn.Close()
 
@@ -240,7 +240,7 @@ Public Class AdminDocument
 
     End Sub
 
-    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
 
 
         If Conn.State = ConnectionState.Open Then Conn.Close()
@@ -297,7 +297,7 @@ Public Class AdminDocument
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If Conn.State = ConnectionState.Open Then Conn.Close()
         Dim cmdupd As New OleDbCommand, cmd1 As OleDbCommand
         Dim er1 As OleDbDataReader
