@@ -1,4 +1,55 @@
-' PLACEHOLDER: replaced by its own issue.
+Imports System.Data.OleDb
+
+''' <summary>
+''' Salary slip: the processed salary (SalPross1) of one employee for the month picked, shown in
+''' ReportView.
+''' </summary>
 Public Class PaySlipRe
-    Inherits System.Windows.Forms.Form
+
+    Private Sub PaySlipRe_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The shared connection may already be open, and opening it again would throw.
+        If (Conn.State = ConnectionState.Open) Then
+            Conn.Close()
+        End If
+        Try
+            Conn.Open()
+            Dim CMD As OleDbCommand = New OleDbCommand("select User_ID from UserC order by User_ID", Conn)
+            Dim RD As OleDbDataReader = CMD.ExecuteReader
+            Do While RD.Read
+                cmbEmpID.Items.Add(RD(0))
+            Loop
+            RD.Close()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        Finally
+            Conn.Close()
+        End Try
+    End Sub
+
+    Private Sub btnShow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShow.Click
+        If cmbEmpID.Text = "" Then
+            MessageBox.Show("Please Select Employee ID", "HRMS", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            cmbEmpID.Focus()
+        Else
+            Try
+                ' The month runs from its first day up to, not including, the first day of the next.
+                Dim first As Date = New Date(dtpMonth.Value.Year, dtpMonth.Value.Month, 1)
+                Dim da As New OleDbDataAdapter("select * from SalPross1 where Emply_ID = ? and SalaryDate >= ? and SalaryDate < ?", Conn)
+                da.SelectCommand.Parameters.AddWithValue("?", cmbEmpID.Text)
+                da.SelectCommand.Parameters.AddWithValue("?", first)
+                da.SelectCommand.Parameters.AddWithValue("?", first.AddMonths(1))
+                Dim ds As New DataSet
+                da.Fill(ds, "SalPross1")
+
+                Dim rpt As New salre
+                rpt.SetDataSource(ds)
+                Dim obj As New ReportView
+                obj.MdiParent = Me.MdiParent
+                obj.Show()
+                obj.CrystalReportViewer1.ReportSource = rpt
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            End Try
+        End If
+    End Sub
 End Class

@@ -1,4 +1,57 @@
-' PLACEHOLDER: replaced by its own issue.
+Imports System.Data.OleDb
+Imports CrystalDecisions.CrystalReports.Engine
+
+''' <summary>
+''' Salary advance report: the advances in SalAdv (employee, date, amount) of the employee picked,
+''' or of all employees, shown in ReportView.
+''' </summary>
 Public Class SalAdvRep
-    Inherits System.Windows.Forms.Form
+
+    Private Sub SalAdvRep_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The shared connection may already be open, and opening it again would throw.
+        If (Conn.State = ConnectionState.Open) Then
+            Conn.Close()
+        End If
+        Try
+            Conn.Open()
+            Dim CMD As OleDbCommand = New OleDbCommand("select User_ID from UserC order by User_ID", Conn)
+            Dim RD As OleDbDataReader = CMD.ExecuteReader
+            Do While RD.Read
+                cmbEmpID.Items.Add(RD(0))
+            Loop
+            RD.Close()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        Finally
+            Conn.Close()
+        End Try
+    End Sub
+
+    Private Sub btnShow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShow.Click
+        If Not chkAll.Checked And cmbEmpID.Text = "" Then
+            MessageBox.Show("Please Select Employee ID", "HRMS", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            cmbEmpID.Focus()
+        Else
+            Try
+                Dim da As OleDbDataAdapter
+                If chkAll.Checked Then
+                    da = New OleDbDataAdapter("select Emply_ID,Name,Sal_Date,Amount from SalAdv order by Emply_ID,Sal_Date", Conn)
+                Else
+                    da = New OleDbDataAdapter("select Emply_ID,Name,Sal_Date,Amount from SalAdv where Emply_ID = ? order by Sal_Date", Conn)
+                    da.SelectCommand.Parameters.AddWithValue("?", cmbEmpID.Text)
+                End If
+                Dim ds As New DataSet
+                da.Fill(ds, "SalAdv")
+
+                Dim rpt As New ReportDocument
+                rpt.SetDataSource(ds)
+                Dim obj As New ReportView
+                obj.MdiParent = Me.MdiParent
+                obj.Show()
+                obj.CrystalReportViewer1.ReportSource = rpt
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            End Try
+        End If
+    End Sub
 End Class

@@ -1,4 +1,29 @@
-' PLACEHOLDER: replaced by its own issue.
+Imports System.Data.OleDb
+
+''' <summary>
+''' Salary report: the processed salary (SalPross1) of every employee for the month picked, shown
+''' in ReportView.
+''' </summary>
 Public Class SalaryReport
-    Inherits System.Windows.Forms.Form
+
+    Private Sub btnShow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShow.Click
+        Try
+            ' The month runs from its first day up to, not including, the first day of the next.
+            Dim first As Date = New Date(dtpMonth.Value.Year, dtpMonth.Value.Month, 1)
+            Dim da As New OleDbDataAdapter("select * from SalPross1 where SalaryDate >= ? and SalaryDate < ? order by Emply_ID", Conn)
+            da.SelectCommand.Parameters.AddWithValue("?", first)
+            da.SelectCommand.Parameters.AddWithValue("?", first.AddMonths(1))
+            Dim ds As New DataSet
+            da.Fill(ds, "SalPross1")
+
+            Dim rpt As New salre
+            rpt.SetDataSource(ds)
+            Dim obj As New ReportView
+            obj.MdiParent = Me.MdiParent
+            obj.Show()
+            obj.CrystalReportViewer1.ReportSource = rpt
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
 End Class

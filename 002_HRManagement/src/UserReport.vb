@@ -1,4 +1,58 @@
-' PLACEHOLDER: replaced by its own issue.
+Imports System.Data.OleDb
+Imports CrystalDecisions.CrystalReports.Engine
+
+''' <summary>
+''' Employee history: the record (UserC), salary revisions (SalaryMaster) and memos (Memo) of the
+''' employee picked, shown in ReportView.
+''' </summary>
 Public Class UserReport
-    Inherits System.Windows.Forms.Form
+
+    Private Sub UserReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The shared connection may already be open, and opening it again would throw.
+        If (Conn.State = ConnectionState.Open) Then
+            Conn.Close()
+        End If
+        Try
+            Conn.Open()
+            Dim CMD As OleDbCommand = New OleDbCommand("select User_ID from UserC order by User_ID", Conn)
+            Dim RD As OleDbDataReader = CMD.ExecuteReader
+            Do While RD.Read
+                cmbEmpID.Items.Add(RD(0))
+            Loop
+            RD.Close()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        Finally
+            Conn.Close()
+        End Try
+    End Sub
+
+    Private Sub btnShow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShow.Click
+        If cmbEmpID.Text = "" Then
+            MessageBox.Show("Please Select Employee ID", "HRMS", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            cmbEmpID.Focus()
+        Else
+            Try
+                Dim ds As New DataSet
+                Dim da As New OleDbDataAdapter("select * from UserC where User_ID = ?", Conn)
+                da.SelectCommand.Parameters.AddWithValue("?", cmbEmpID.Text)
+                da.Fill(ds, "UserC")
+                Dim da2 As New OleDbDataAdapter("select * from SalaryMaster where UserID = ?", Conn)
+                da2.SelectCommand.Parameters.AddWithValue("?", cmbEmpID.Text)
+                da2.Fill(ds, "SalaryMaster")
+                Dim da3 As New OleDbDataAdapter("select * from Memo where User_ID = ?", Conn)
+                da3.SelectCommand.Parameters.AddWithValue("?", cmbEmpID.Text)
+                da3.Fill(ds, "Memo")
+
+                Dim rpt As New ReportDocument
+                rpt.SetDataSource(ds)
+                Dim obj As New ReportView
+                obj.MdiParent = Me.MdiParent
+                obj.Show()
+                obj.CrystalReportViewer1.ReportSource = rpt
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            End Try
+        End If
+    End Sub
 End Class

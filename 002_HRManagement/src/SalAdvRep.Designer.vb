@@ -1,0 +1,86 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class SalAdvRep
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.cmbEmpID = New System.Windows.Forms.ComboBox
+        Me.chkAll = New System.Windows.Forms.CheckBox
+        Me.btnShow = New System.Windows.Forms.Button
+        Me.SuspendLayout()
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(12, 15)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(82, 13)
+        Me.Label1.TabIndex = 0
+        Me.Label1.Text = "Employee ID"
+        '
+        'cmbEmpID
+        '
+        Me.cmbEmpID.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbEmpID.FormattingEnabled = True
+        Me.cmbEmpID.Location = New System.Drawing.Point(100, 12)
+        Me.cmbEmpID.Name = "cmbEmpID"
+        Me.cmbEmpID.Size = New System.Drawing.Size(150, 21)
+        Me.cmbEmpID.TabIndex = 1
+        '
+        'chkAll
+        '
+        Me.chkAll.Location = New System.Drawing.Point(100, 42)
+        Me.chkAll.Name = "chkAll"
+        Me.chkAll.Size = New System.Drawing.Size(150, 17)
+        Me.chkAll.TabIndex = 2
+        Me.chkAll.Text = "All Employees"
+        Me.chkAll.UseVisualStyleBackColor = True
+        '
+        'btnShow
+        '
+        Me.btnShow.Location = New System.Drawing.Point(175, 72)
+        Me.btnShow.Name = "btnShow"
+        Me.btnShow.Size = New System.Drawing.Size(75, 23)
+        Me.btnShow.TabIndex = 3
+        Me.btnShow.Text = "&Show"
+        Me.btnShow.UseVisualStyleBackColor = True
+        '
+        'SalAdvRep
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(270, 107)
+        Me.Controls.Add(Me.btnShow)
+        Me.Controls.Add(Me.chkAll)
+        Me.Controls.Add(Me.cmbEmpID)
+        Me.Controls.Add(Me.Label1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.MaximizeBox = False
+        Me.Name = "SalAdvRep"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Salary Advance Report"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents cmbEmpID As System.Windows.Forms.ComboBox
+    Friend WithEvents chkAll As System.Windows.Forms.CheckBox
+    Friend WithEvents btnShow As System.Windows.Forms.Button
+End Class
