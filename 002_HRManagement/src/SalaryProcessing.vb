@@ -117,7 +117,7 @@ Partial Public Class SalaryProcessing
     End Sub
 
 
-    Private Sub SalaryProcessing_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SalaryProcessing_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' With implicit conversion, the 0 is stored as the text "0".
         TextBox31.Text = 0
         TextBox32.Text = 0
@@ -139,6 +139,208 @@ Partial Public Class SalaryProcessing
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
+    End Sub
+
+    ' The month's figures. CDbl throws on empty or non-numeric text; the caller reports it.
+    Private Sub CalcOTRate()
+        ' The daily rate (Basic * 12 / 365) over an 8-hour day.
+        TextBox32.Text = CStr(Math.Round(CDbl(TextBox4.Text) * 12 / 365 / 8, 2))
+    End Sub
+
+    Private Sub CalcOTAmount()
+        TextBox33.Text = CStr(Math.Round(CDbl(TextBox31.Text) * CDbl(TextBox32.Text), 2))
+    End Sub
+
+    Private Sub CalcAddTotal()
+        TextBox30.Text = CStr(CDbl(TextBox4.Text) + CDbl(TextBox5.Text) + CDbl(TextBox6.Text) + CDbl(TextBox7.Text) + CDbl(TextBox8.Text))
+    End Sub
+
+    Private Sub CalcDedTotal()
+        TextBox39.Text = CStr(CDbl(TextBox40.Text) + CDbl(TextBox41.Text) + CDbl(TextBox42.Text) + CDbl(TextBox35.Text))
+    End Sub
+
+    Private Sub CalcClosing()
+        TextBox43.Text = CStr(CDbl(TextBox36.Text) + CDbl(TextBox37.Text) - CDbl(TextBox38.Text))
+    End Sub
+
+    Private Sub CalcNetPay()
+        TextBox22.Text = CStr(CDbl(TextBox30.Text) + CDbl(TextBox33.Text) + CDbl(TextBox28.Text) + CDbl(TextBox29.Text) - CDbl(TextBox39.Text))
+    End Sub
+
+    Private Sub Calculate()
+        CalcOTRate()
+        CalcOTAmount()
+        CalcAddTotal()
+        CalcDedTotal()
+        CalcClosing()
+        CalcNetPay()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Try
+            Calculate()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub TextBox32_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox32.GotFocus
+        Try
+            CalcOTRate()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub TextBox33_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox33.GotFocus
+        Try
+            CalcOTAmount()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub TextBox39_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox39.GotFocus
+        Try
+            CalcDedTotal()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    ' These fire on every keystroke and on the sets above, so Val is used and nothing is shown.
+    Private Sub TextBox32_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox32.TextChanged
+        TextBox33.Text = CStr(Math.Round(Val(TextBox31.Text) * Val(TextBox32.Text), 2))
+    End Sub
+
+    Private Sub TextBox33_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox33.TextChanged, TextBox39.TextChanged
+        TextBox22.Text = CStr(Val(TextBox30.Text) + Val(TextBox33.Text) + Val(TextBox28.Text) + Val(TextBox29.Text) - Val(TextBox39.Text))
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        If (Not IsNumeric(LAmt.Text)) Then
+            MessageBox.Show("Amount Should Be Numeric", "HRMS", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            LAmt.Focus()
+            LAmt.SelectAll()
+        ElseIf (Not IsNumeric(LRate.Text)) Then
+            MessageBox.Show("Rate Should Be Numeric", "HRMS", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            LRate.Focus()
+            LRate.SelectAll()
+        Else
+            ' Flat rate: the amount plus its yearly interest, spread over the months.
+            LPay.Text = CStr(Math.Round(CDbl(LAmt.Text) * (1 + CDbl(LRate.Text) / 100 * NYears.Value) / (NYears.Value * 12), 2))
+        End If
+    End Sub
+
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        LType.Text = ""
+        LAmt.Text = ""
+        LRate.Text = ""
+        LPay.Text = ""
+        NYears.Value = 1
+        DateTimePicker3.Value = Date.Today
+    End Sub
+
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        TextBox40.Text = LPay.Text
+    End Sub
+
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        Try
+            CalcNetPay()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+        Try
+            CalcAddTotal()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+        If (ComboBox1.Text = "") Then
+            MessageBox.Show("Please Select User ID", "HRMS", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            ComboBox1.Focus()
+            Exit Sub
+        End If
+        If Conn.State = ConnectionState.Open Then Conn.Close()
+        Try
+            Calculate()
+            Conn.Open()
+            Dim Cmd As New OleDbCommand("insert into SalPross1 (Emply_ID,Name,Branch,Department,Profession,Basic,Housing,Food,Conveyance,OTher,SalaryDate,AddTotal,Loan,Telephone,SalaryAdvance,Others,DedTotal,OTHours,OTRate,Amount,Bonus,Commision,NetPay,Opening,Taken,Paid,Closing) values (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", Conn)
+            Cmd.Parameters.AddWithValue("?", ComboBox1.Text)
+            For Each t As TextBox In New TextBox() {TextBox1, TextBox45, TextBox2, TextBox3, TextBox4, TextBox5, TextBox6, TextBox7, TextBox8}
+                Cmd.Parameters.AddWithValue("?", t.Text)
+            Next
+            Cmd.Parameters.AddWithValue("?", DateTimePicker2.Value.Date)
+            For Each t As TextBox In New TextBox() {TextBox30, TextBox40, TextBox41, TextBox42, TextBox35, TextBox39, TextBox31, TextBox32, TextBox33, TextBox28, TextBox29, TextBox22, TextBox36, TextBox37, TextBox38, TextBox43}
+                Cmd.Parameters.AddWithValue("?", t.Text)
+            Next
+            Cmd.ExecuteNonQuery()
+            MessageBox.Show("Records Are Entered", "HRMS")
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+        Conn.Close()
+    End Sub
+
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
+        For Each t As TextBox In New TextBox() {TextBox28, TextBox29, TextBox30, TextBox22, TextBox31, TextBox32, TextBox33, TextBox40, TextBox41, TextBox42, TextBox35, TextBox39, TextBox36, TextBox37, TextBox38, TextBox43}
+            t.Text = "0"
+        Next
+        Button7_Click(Me, EventArgs.Empty)
+    End Sub
+
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+        If ComboBox1.SelectedIndex < ComboBox1.Items.Count - 1 Then ComboBox1.SelectedIndex += 1
+        Button12_Click(Me, EventArgs.Empty)
+    End Sub
+
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
+        Try
+            CalcClosing()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
+        If Conn.State = ConnectionState.Open Then Conn.Close()
+        Try
+            Conn.Open()
+            ' The last month's Closing is this month's Opening.
+            Dim Cmd As New OleDbCommand("select Closing from SalPross1 where Emply_ID = ? order by SalaryDate desc", Conn)
+            Cmd.Parameters.AddWithValue("?", ComboBox1.Text)
+            Dim Dr As OleDbDataReader = Cmd.ExecuteReader
+            TextBox36.Text = "0"
+            If Dr.Read = True Then TextBox36.Text = Convert.ToString(Dr(0))
+            Dr.Close()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+        Conn.Close()
+    End Sub
+
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
+        TextBox39_GotFocus(Me, EventArgs.Empty)
+    End Sub
+
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
+        For Each t As TextBox In New TextBox() {TextBox40, TextBox41, TextBox42, TextBox35, TextBox39}
+            t.Text = "0"
+        Next
+    End Sub
+
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
+        ComboBox1_SelectedIndexChanged(Me, EventArgs.Empty)
     End Sub
 
 End Class
