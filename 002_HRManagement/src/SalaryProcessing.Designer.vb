@@ -477,7 +477,7 @@ Partial Class SalaryProcessing
         '
         Me.DateTimePicker2.Location = New System.Drawing.Point(520, 10)
         Me.DateTimePicker2.Name = "DateTimePicker2"
-        Me.DateTimePicker2.Size = New System.Drawing.Size(140, 20)
+        Me.DateTimePicker2.Size = New System.Drawing.Size(200, 20)
         Me.DateTimePicker2.TabIndex = 41
         '
         'Label3
@@ -698,7 +698,7 @@ Partial Class SalaryProcessing
         '
         Me.DateTimePicker3.Location = New System.Drawing.Point(122, 354)
         Me.DateTimePicker3.Name = "DateTimePicker3"
-        Me.DateTimePicker3.Size = New System.Drawing.Size(140, 20)
+        Me.DateTimePicker3.Size = New System.Drawing.Size(200, 20)
         Me.DateTimePicker3.TabIndex = 70
         '
         'Label18
