@@ -20,15 +20,15 @@ Public Class Salary_Processing
         Dim cb As OleDb.OleDbCommandBuilder = New OleDbCommandBuilder(sda)
         sda.Fill(ds, "Earning")
         bm = Me.BindingContext(ds, "Earning")
-        DataGridView1.DataSource = ds
-        DataGridView1.DataMember = "Earning"
-
         DataGridView1.Columns(0).DataPropertyName = "User_ID"
         DataGridView1.Columns(1).DataPropertyName = "Basic"
         DataGridView1.Columns(2).DataPropertyName = "Housing"
         DataGridView1.Columns(3).DataPropertyName = "Transport"
         DataGridView1.Columns(4).DataPropertyName = "Fuel"
         DataGridView1.Columns(5).DataPropertyName = "Other"
+        DataGridView1.DataSource = ds
+        DataGridView1.DataMember = "Earning"
+
         Conn.Close()
 
         Conn.Open()
@@ -38,9 +38,9 @@ Public Class Salary_Processing
         Dim cb1 As OleDb.OleDbCommandBuilder = New OleDbCommandBuilder(sda1)
         sda1.Fill(ds1, "Earning")
         bm = Me.BindingContext(ds1, "Earning")
+        DataGridView2.Columns(0).DataPropertyName = "User_ID"
         DataGridView2.DataSource = ds1
         DataGridView2.DataMember = "Earning"
-        DataGridView2.Columns(0).DataPropertyName = "User_ID"
 
         Conn.Close()
         Conn.Open()
@@ -52,10 +52,10 @@ Public Class Salary_Processing
         Dim cb2 As OleDb.OleDbCommandBuilder = New OleDbCommandBuilder(sda1)
         sda2.Fill(ds2, "Earning")
         bm = Me.BindingContext(ds1, "Earning")
-        DataGridView3.DataSource = ds2
-        DataGridView3.DataMember = "Earning"
         DataGridView3.Columns(0).DataPropertyName = "User_ID"
         DataGridView3.Columns(2).DataPropertyName = "Housing"
+        DataGridView3.DataSource = ds2
+        DataGridView3.DataMember = "Earning"
 
         Dim sda3 As New OleDbDataAdapter("select User_ID from Earning", conn)
         Dim ds3 As New DataSet
@@ -65,9 +65,9 @@ Public Class Salary_Processing
 
 
         bm = Me.BindingContext(ds1, "Earning")
+        DataGridView4.Columns(0).DataPropertyName = "User_ID"
         DataGridView4.DataSource = ds1
         DataGridView4.DataMember = "Earning"
-        DataGridView4.Columns(0).DataPropertyName = "User_ID"
 
 
         Conn.Close()
