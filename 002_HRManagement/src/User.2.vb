@@ -53,7 +53,7 @@ Partial Public Class User
 
     End Sub
 
-    Private Sub TextBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox1.KeyDown
 
         ' KeyPress carries only a character, not a key code, so the code is kept here. KeyDown
         ' fires before KeyPress for the same key.
@@ -61,7 +61,7 @@ Partial Public Class User
 
     End Sub
 
-    Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
 
         ' Pressing Enter in the ID box runs the same existence check as Button5.
         If d = Keys.Return Then
@@ -143,7 +143,7 @@ Partial Public Class User
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If (Conn.State = ConnectionState.Open) Then Conn.Close()
         Try
             Conn.Open()
@@ -322,6 +322,8 @@ Partial Public Class User
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         Try
             TabControl1.SelectedTab = TabPage3
+            ' Lists the salary revisions of this ID in ComboBox16 ("Revision ID:").
+            Button27_Click(Me, System.EventArgs.Empty)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             MsgBox(ex.ToString)
@@ -353,6 +355,361 @@ Partial Public Class User
             MessageBox.Show(ex.Message)
             MsgBox(ex.ToString)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' A command on the open Conn with one "?" parameter per value, in placeholder order.
+    ''' </summary>
+    Private Function Command(ByVal sql As String, ByVal ParamArray values() As Object) As OleDbCommand
+        Dim cmd As New OleDbCommand(sql, Conn)
+        For Each v As Object In values
+            cmd.Parameters.AddWithValue("?", v)
+        Next
+        Return cmd
+    End Function
+
+    Private Function Exists(ByVal sql As String, ByVal ParamArray values() As Object) As Boolean
+        Dim Dr As OleDbDataReader = Command(sql, values).ExecuteReader()
+        Exists = Dr.HasRows
+        Dr.Close()
+    End Function
+
+    ''' <summary>
+    ''' Shows msg and puts the focus on ctl when refused is True, so the caller stops.
+    ''' </summary>
+    Private Function Missing(ByVal ctl As Control, ByVal refused As Boolean, ByVal msg As String) As Boolean
+        If refused Then
+            MessageBox.Show(msg, "HRMS", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            ctl.Focus()
+            If TypeOf ctl Is TextBox Then CType(ctl, TextBox).SelectAll()
+        End If
+        Return refused
+    End Function
+
+    Private Function AmountsAreNumeric(ByVal ParamArray boxes() As TextBox) As Boolean
+        For Each t As TextBox In boxes
+            If Missing(t, Not IsNumeric(t.Text), "Amount Should Be Numeric") Then Return False
+        Next
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Fills a list from the first column of a query. It runs on every drop-down, so entries
+    ''' added meanwhile in the master forms appear without reopening this form.
+    ''' </summary>
+    Private Sub FillList(ByVal cmb As ComboBox, ByVal sql As String, ByVal ParamArray values() As Object)
+        If (Conn.State = ConnectionState.Open) Then Conn.Close()
+        Try
+            Conn.Open()
+            Dim Dr As OleDbDataReader = Command(sql, values).ExecuteReader()
+            cmb.Items.Clear()
+            While Dr.Read
+                cmb.Items.Add(Dr.Item(0))
+            End While
+            Dr.Close()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+        Conn.Close()
+    End Sub
+
+    Private Sub cmbReportingTo_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbReportingTo.DropDown
+        FillList(cmbReportingTo, "select User_ID from UserC")
+    End Sub
+
+    Private Sub cmbDocType_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbDocType.DropDown
+        FillList(cmbDocType, "select Document  From Document")
+    End Sub
+
+    Private Sub ComboBox14_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox14.DropDown
+        FillList(ComboBox14, "select distinct Qualification  From Qualification")
+    End Sub
+
+    Private Sub cmbLanguage_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbLanguage.DropDown
+        FillList(cmbLanguage, "select distinct Language  From Language")
+    End Sub
+
+    ' The "..." buttons open the master form of the list beside them.
+    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
+        Dim obj As New Branch1
+        obj.MdiParent = Me.MdiParent
+        obj.Show()
+    End Sub
+
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
+        Dim obj As New Document
+        obj.MdiParent = Me.MdiParent
+        obj.Show()
+    End Sub
+
+    Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button32.Click
+        Dim obj As New Qualification
+        obj.MdiParent = Me.MdiParent
+        obj.Show()
+    End Sub
+
+    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
+        Dim obj As New Profession1
+        obj.MdiParent = Me.MdiParent
+        obj.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Submit: stores the employee (UserC), the earnings (Earning) and, through Button24, the
+    ''' documents. The form is not cleared: the Dependance, Costing and Memos tabs go on with this ID.
+    ''' </summary>
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+        If Missing(TextBox1, TextBox1.Text.Trim = "", "Please Enter User ID") Then Exit Sub
+        If Missing(TextBox2, TextBox2.Text.Trim = "", "Please Enter Name") Then Exit Sub
+        If Not AmountsAreNumeric(TextBox13, TextBox14, TextBox15, TextBox16, TextBox17) Then Exit Sub
+        If (Conn.State = ConnectionState.Open) Then Conn.Close()
+        Try
+            Conn.Open()
+            If Exists("select User_ID from UserC where User_ID = ?", TextBox1.Text) Then
+                MsgBox("The User Exist")
+            Else
+                TextBox18_GotFocus(Me, System.EventArgs.Empty)
+                TextBox20_GotFocus(Me, System.EventArgs.Empty)
+                ' times is a number column: text that is no number goes in as NULL.
+                Command("insert into UserC (User_ID,Name,Status,Joined_Dat,Sponser,Department,Profession,Nationality,BrthPalce,BirthDate,LocalAddress,PermanentAddress,Tel,EmergencyResPhone,TelMobile,EmergencyMobile,Remarks,Branch,contactPerson,TicketEligi,times,HOD) values (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", _
+                    TextBox1.Text, TextBox2.Text, ComboBox1.Text, DateTimePicker3.Value.ToShortDateString, ComboBox2.Text, _
+                    ComboBox3.Text, ComboBox4.Text, ComboBox6.Text, TextBox28.Text, DateTimePicker4.Value.ToShortDateString, _
+                    TextBox5.Text, TextBox8.Text, TextBox6.Text, TextBox3.Text, TextBox9.Text, TextBox10.Text, TextBox7.Text, _
+                    ComboBox15.Text, txtContact.Text, cmbTicketElgibility.Text, _
+                    If(IsNumeric(txtTimes.Text), CObj(CDec(txtTimes.Text)), DBNull.Value), cmbReportingTo.Text).ExecuteNonQuery()
+                ' Food and Conveyance go to Transport and Fuel, the 3rd and 4th amounts of Earning.
+                Command("insert into Earning (User_ID,Name,Basic,Housing,Transport,Fuel,Other,NetAmt,Daily,BankName,AccNo,PaymentType) values (?,?,?,?,?,?,?,?,?,?,?,?)", _
+                    TextBox1.Text, TextBox2.Text, TextBox13.Text, TextBox14.Text, TextBox15.Text, TextBox16.Text, _
+                    TextBox17.Text, TextBox18.Text, TextBox20.Text, ComboBox7.Text, TextBox21.Text, ComboBox5.Text).ExecuteNonQuery()
+                Conn.Close()
+                Button24_Click(Me, System.EventArgs.Empty)
+                MessageBox.Show("Records Are Entered", "HRMS")
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+        Conn.Close()
+    End Sub
+
+    ' Documents: rows wait in the grid until Submit. The hidden User_ID and Name columns carry the
+    ' employee the row was added for.
+    Private Sub btnAd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAd.Click
+        If Missing(TextBox1, TextBox1.Text.Trim = "", "Please Enter User ID") Then Exit Sub
+        If Missing(cmbDocType, cmbDocType.Text = "", "Please Select Doc_Type") Then Exit Sub
+        DataGridView2.Rows.Add(cmbDocType.Text, TextBox1.Text, TextBox2.Text, txtRef.Text, DtIssu.Text, dtExp.Text, cmbStatus.Text)
+        txtRef.Text = ""
+    End Sub
+
+    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+        Do While DataGridView2.SelectedRows.Count > 0
+            DataGridView2.Rows.Remove(DataGridView2.SelectedRows(0))
+        Loop
+    End Sub
+
+    ' Hidden; called by Submit (Button14), which shows the message.
+    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
+        If (Conn.State = ConnectionState.Open) Then Conn.Close()
+        Try
+            Conn.Open()
+            For Each r As DataGridViewRow In DataGridView2.Rows
+                Dim cmd As OleDbCommand = Command("insert into UserDoc (User_ID,Name,Doc_type,Ref_No,IssueDate,ExpDate,status) values (?,?,?,?,?,?,?)")
+                For Each i As Integer In New Integer() {1, 2, 0, 3, 4, 5, 6}
+                    cmd.Parameters.AddWithValue("?", Convert.ToString(r.Cells(i).Value))
+                Next
+                cmd.ExecuteNonQuery()
+            Next
+            DataGridView2.Rows.Clear()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+        Conn.Close()
+    End Sub
+
+    ' Earnings: a revision (SalaryMaster) is the User ID followed by the short date, as the Salary
+    ' Master form makes it. Button26 and Button27 are hidden.
+    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
+        FillList(ComboBox16, "select Revision from SalaryMaster where UserID = ?", TextBox1.Text)
+    End Sub
+
+    Private Sub ComboBox16_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox16.SelectedIndexChanged
+        If ComboBox16.SelectedIndex = -1 Then Exit Sub
+        If (Conn.State = ConnectionState.Open) Then Conn.Close()
+        Try
+            Conn.Open()
+            Dim Dr As OleDbDataReader = Command("select Basic,Housing,Food,Conveyance from SalaryMaster where Revision = ?", Convert.ToString(ComboBox16.SelectedItem)).ExecuteReader()
+            While Dr.Read
+                TextBox13.Text = Convert.ToString(Dr(0))
+                TextBox14.Text = Convert.ToString(Dr(1))
+                TextBox15.Text = Convert.ToString(Dr(2))
+                TextBox16.Text = Convert.ToString(Dr(3))
+            End While
+            Dr.Close()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+        Conn.Close()
+    End Sub
+
+    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
+        If Missing(TextBox1, TextBox1.Text.Trim = "", "Please Enter User ID") Then Exit Sub
+        If Not AmountsAreNumeric(TextBox13, TextBox14, TextBox15, TextBox16) Then Exit Sub
+        Dim rev As String = TextBox1.Text & DateTimePicker1.Value.ToShortDateString
+        If (Conn.State = ConnectionState.Open) Then Conn.Close()
+        Try
+            Conn.Open()
+            If Exists("select Revision from SalaryMaster where Revision = ?", rev) Then
+                MessageBox.Show("The Same Revision ID Exist", "HRMS")
+            Else
+                Command("insert into SalaryMaster Values(?,?,?,?,?,?,?)", TextBox1.Text, DateTimePicker1.Value.ToShortDateString, _
+                    rev, TextBox13.Text, TextBox14.Text, TextBox15.Text, TextBox16.Text).ExecuteNonQuery()
+                Conn.Close()
+                MessageBox.Show("Records Are Entered", "HRMS")
+                Button27_Click(Me, System.EventArgs.Empty)
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+        Conn.Close()
+    End Sub
+
+    ' Profile: qualifications, languages and experience are kept in the lists only.
+    Private Sub btnAdd1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd1.Click
+        If Missing(ComboBox14, ComboBox14.Text = "", "Please Select Qualification") Then Exit Sub
+        If Not ListBox2.Items.Contains(ComboBox14.Text) Then ListBox2.Items.Add(ComboBox14.Text)
+    End Sub
+
+    Private Sub btnAdd3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd3.Click
+        If Missing(cmbLanguage, cmbLanguage.Text = "", "Please Select Language") Then Exit Sub
+        If Not ListBox3.Items.Contains(cmbLanguage.Text) Then ListBox3.Items.Add(cmbLanguage.Text)
+    End Sub
+
+    ' No language master form exists: "..." adds the typed language to the Language list.
+    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
+        If Missing(cmbLanguage, cmbLanguage.Text.Trim = "", "Please Enter Language") Then Exit Sub
+        If (Conn.State = ConnectionState.Open) Then Conn.Close()
+        Try
+            Conn.Open()
+            If Not Exists("select Language from Language where Language = ?", cmbLanguage.Text) Then
+                Command("insert into Language (Language) values (?)", cmbLanguage.Text).ExecuteNonQuery()
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+        Conn.Close()
+    End Sub
+
+    Private Sub DateTimePicker5_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker5.ValueChanged
+        ' Years between From and To, to two places, as TextBox20 counts 365 days a year.
+        txtYears.Text = CStr(Math.Round(DateDiff(DateInterval.Day, DateTimePicker2.Value.Date, DateTimePicker5.Value.Date) / 365, 2))
+    End Sub
+
+    Private Sub btnAdd2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd2.Click
+        If Missing(txtCompany, txtCompany.Text.Trim = "", "Please Enter Company Name") Then Exit Sub
+        If Missing(txtYears, Not IsNumeric(txtYears.Text), "Years Should Be Numeric") Then Exit Sub
+        Dim li As ListViewItem = ListView2.Items.Add(txtCompany.Text)
+        li.SubItems.Add(cmbProfession.Text)
+        li.SubItems.Add(DateTimePicker2.Text)
+        li.SubItems.Add(DateTimePicker5.Text)
+        li.SubItems.Add(txtYears.Text)
+        txtTotalYears.Text = CStr(CDbl(txtTotalYears.Text) + CDbl(txtYears.Text))
+        txtCompany.Text = ""
+        txtYears.Text = "0"
+    End Sub
+
+    ' Dependance: rows wait in the list until Save.
+    Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
+        If Missing(txtSpouseName, txtSpouseName.Text.Trim = "", "Please Enter Spouse Name") Then Exit Sub
+        Dim li As ListViewItem = ListView1.Items.Add(txtSpouseName.Text)
+        li.SubItems.Add(cmbRelation.Text)
+        li.SubItems.Add(dtDOB.Text)
+        li.SubItems.Add(txtPassport.Text)
+        li.SubItems.Add(dtPassExp.Text)
+        li.SubItems.Add(dtVisExp.Text)
+        li.SubItems.Add(dtHealExp.Text)
+        li.SubItems.Add(If(rdbYes.Checked, "Yes", If(rdbNo.Checked, "No", "")))
+        txtSpouseName.Text = ""
+        txtPassport.Text = ""
+    End Sub
+
+    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click
+        Do While ListView1.SelectedItems.Count > 0
+            ListView1.SelectedItems(0).Remove()
+        Loop
+    End Sub
+
+    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
+        If Missing(TextBox1, TextBox1.Text.Trim = "", "Please Enter User ID") Then Exit Sub
+        If Missing(ListView1, ListView1.Items.Count = 0, "Please Add Dependance Details") Then Exit Sub
+        If (Conn.State = ConnectionState.Open) Then Conn.Close()
+        Try
+            Conn.Open()
+            For Each li As ListViewItem In ListView1.Items
+                Dim cmd As OleDbCommand = Command("insert into Dependance (User_ID,SpouseName,Relation,DOB,PassportNo,PPExpiry,VisaExpiry,HealthCardExpiry,TicketEligibility) values (?,?,?,?,?,?,?,?,?)", TextBox1.Text)
+                For Each s As ListViewItem.ListViewSubItem In li.SubItems
+                    cmd.Parameters.AddWithValue("?", s.Text)
+                Next
+                cmd.ExecuteNonQuery()
+            Next
+            Conn.Close()
+            MessageBox.Show("Records Are Entered", "HRMS")
+            ' Cleared so that a second Save adds no duplicates.
+            ListView1.Items.Clear()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+        Conn.Close()
+    End Sub
+
+    ' Costing: the checked expence heads of this ID, listed in DataGridView3.
+    Private Sub ShowCosting()
+        If (Conn.State = ConnectionState.Open) Then Conn.Close()
+        Try
+            Conn.Open()
+            dsCos.Clear()
+            sdaCos = New OleDbDataAdapter("select Costing from Costing where Employee_Id = ?", Conn)
+            sdaCos.SelectCommand.Parameters.AddWithValue("?", TextBox1.Text)
+            sdaCos.Fill(dsCos, "Costing")
+            DataGridView3.DataSource = dsCos
+            DataGridView3.DataMember = "Costing"
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+        Conn.Close()
+    End Sub
+
+    Private Sub btnAddCos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddCos.Click
+        If Missing(TextBox1, TextBox1.Text.Trim = "", "Please Enter User ID") Then Exit Sub
+        If Missing(CheckedListBox1, CheckedListBox1.CheckedItems.Count = 0, "Please Select Costing") Then Exit Sub
+        If (Conn.State = ConnectionState.Open) Then Conn.Close()
+        Try
+            Conn.Open()
+            ' A heading the ID already has is skipped: the two together are the key of Costing.
+            For Each item As Object In CheckedListBox1.CheckedItems
+                If Not Exists("select Costing from Costing where Employee_Id = ? and Costing = ?", TextBox1.Text, Convert.ToString(item)) Then
+                    Command("insert into Costing (Employee_Id,Costing) values (?,?)", TextBox1.Text, Convert.ToString(item)).ExecuteNonQuery()
+                End If
+            Next
+            For i As Integer = 0 To CheckedListBox1.Items.Count - 1
+                CheckedListBox1.SetItemChecked(i, False)
+            Next
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+        Conn.Close()
+        ShowCosting()
+    End Sub
+
+    Private Sub btnDelCos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelCos.Click
+        If DataGridView3.CurrentRow Is Nothing Then Exit Sub
+        If (Conn.State = ConnectionState.Open) Then Conn.Close()
+        Try
+            Conn.Open()
+            Command("delete from Costing where Employee_Id = ? and Costing = ?", TextBox1.Text, Convert.ToString(DataGridView3.CurrentRow.Cells(0).Value)).ExecuteNonQuery()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+        Conn.Close()
+        ShowCosting()
     End Sub
 
 End Class

@@ -67,8 +67,8 @@ Public Class frmJobChange
             userForm.Show()
             userForm.TextBox1.Text = cmbEmpID.Text
             userForm.ListBox1.Focus()
-            ' SelectedIndex 0 needs ListBox1 to hold at least one item here, or it throws.
-            userForm.ListBox1.SelectedIndex = 0
+            ' ListBox1 may be empty (User fills it nowhere), and SelectedIndex 0 would then throw.
+            If userForm.ListBox1.Items.Count > 0 Then userForm.ListBox1.SelectedIndex = 0
             userForm.ListBox1.Visible = False
             userForm.TextBox1.Focus()
             userForm.TextBox1.SelectAll()
@@ -169,7 +169,7 @@ Public Class frmJobChange
             userForm.Show()
             userForm.TextBox1.Text = cmbEmpID1.Text
             userForm.ListBox1.Focus()
-            userForm.ListBox1.SelectedIndex = 0
+            If userForm.ListBox1.Items.Count > 0 Then userForm.ListBox1.SelectedIndex = 0
             userForm.ListBox1.Visible = False
             userForm.TextBox1.Focus()
             userForm.TextBox1.SelectAll()
