@@ -2267,18 +2267,21 @@ Partial Class User
         '
         'Column0
         '
+        Me.Column0.DataPropertyName = "Memo_Date"
         Me.Column0.HeaderText = "Memo_Date"
         Me.Column0.Name = "Column0"
         Me.Column0.Width = 110
         '
         'Column1
         '
+        Me.Column1.DataPropertyName = "Type"
         Me.Column1.HeaderText = "Type"
         Me.Column1.Name = "Column1"
         Me.Column1.Width = 110
         '
         'Column2
         '
+        Me.Column2.DataPropertyName = "Remarks"
         Me.Column2.HeaderText = "Remarks"
         Me.Column2.Name = "Column2"
         Me.Column2.Width = 320
