@@ -173,7 +173,9 @@ Public Class AdminDocument
         End Set
     End Property
 
-    Private Sub ComboBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.TextChanged
+    ' Mono raises no TextChanged when a DropDownList selection changes; SelectedIndexChanged
+    ' comes with every selection on both runtimes.
+    Private Sub ComboBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
 
         If Conn.State = ConnectionState.Open Then Conn.Close()
 

@@ -53,8 +53,9 @@ Public Class frmRescheduleTraining
 
     Private Sub dtScFrom_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtScFrom.ValueChanged
         Try
-            ' Throws past the picker's MaxDate; dtScTo then keeps its old value.
-            dtScTo.Value = dtScFrom.Value.AddDays(days)
+            ' Throws past the picker's MaxDate; dtScTo then keeps its old value. Both ends count
+            ' in days, as in btnUpdate_Click.
+            dtScTo.Value = dtScFrom.Value.AddDays(days - 1)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

@@ -89,7 +89,7 @@ Public Class ExistingFormsTests
     <Fact>
     Public Sub GradingAddStoresNameAndRange()
         Try
-            Db.Exec("insert into Checks values(?)", 9071.5)
+            Db.Exec("insert into Checks values(?), (?)", 10.25, 9071.5)
             Using dlg As New Dialogs, f As New HRManagement.frmGrading
                 f.Show()
                 Assert.True(f.cmbTo.Maximum >= 9071.5D)
@@ -103,7 +103,7 @@ Public Class ExistingFormsTests
             Assert.Equal({10.5, 9071.5}, {CDbl(r(0)), CDbl(r(1))})
         Finally
             Db.Exec("delete from Grading where gradingName = ?", "T_forms_1")
-            Db.Exec("delete from Checks where checkValue = ?", 9071.5)
+            Db.Exec("delete from Checks where checkValue in (?, ?)", 10.25, 9071.5)
         End Try
     End Sub
 
