@@ -14,7 +14,7 @@ Public Class ExistingFormsTests
     ' ---- frmJobName ----
 
     <Fact>
-    Public Sub JobNameAddStoresJobAndDeleteRemovesIt()
+    Public Sub JobNameAddsUpdatesAndDeletesJob()
         Try
             Db.Exec("insert into Prof values(?)", "T_forms_Prof")
             Using dlg As New Dialogs, f As New HRManagement.frmJobName
@@ -29,7 +29,11 @@ Public Class ExistingFormsTests
                 Dim r = Db.Rows("select Job_Name, Weightage, Profession, Description from Jobs where Job_Code = ?", "T_forms_1").Rows(0)
                 Assert.Equal({"Filing", "2.5", "T_forms_Prof", "Files the papers"}, r.ItemArray.Select(Function(v) CStr(v)).ToArray())
 
-                f.DataGridView1.CurrentCell = f.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(g) CStr(g.Cells(0).Value) = "T_forms_1").Cells(0)
+                Dim row = f.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(g) CStr(g.Cells(0).Value) = "T_forms_1")
+                f.DataGridView1.CurrentCell = row.Cells(1)
+                row.Cells(1).Value = "Filing and typing"
+                f.btnUpdate.PerformClick()
+                Assert.Equal("Filing and typing", Db.Scalar("select Job_Name from Jobs where Job_Code = ?", "T_forms_1"))
                 f.btnDelete.PerformClick()
                 Assert.Equal(0, Db.Rows("select * from Jobs where Job_Code = ?", "T_forms_1").Rows.Count)
             End Using
@@ -87,7 +91,7 @@ Public Class ExistingFormsTests
     ' ---- frmGrading ----
 
     <Fact>
-    Public Sub GradingAddStoresNameAndRange()
+    Public Sub GradingAddsUpdatesAndDeletesGrade()
         Try
             Db.Exec("insert into Checks values(?), (?)", 10.25, 9071.5)
             Using dlg As New Dialogs, f As New HRManagement.frmGrading
@@ -97,10 +101,18 @@ Public Class ExistingFormsTests
                 f.cmbFrom.Value = 10.5D
                 f.cmbTo.Value = 9071.5D
                 f.btnAdd.PerformClick()
+                Dim r = Db.Rows("select fromVal, toVal from Grading where gradingName = ?", "T_forms_1").Rows(0)
+                Assert.Equal({10.5, 9071.5}, {CDbl(r(0)), CDbl(r(1))})
+
+                Dim row = f.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(g) CStr(g.Cells(0).Value) = "T_forms_1")
+                f.DataGridView1.CurrentCell = row.Cells(2)
+                row.Cells(2).Value = 20
+                f.btnUpdate.PerformClick()
+                Assert.Equal(20.0, CDbl(Db.Scalar("select toVal from Grading where gradingName = ?", "T_forms_1")))
+                f.btnDelete.PerformClick()
+                Assert.Equal(0, Db.Rows("select * from Grading where gradingName = ?", "T_forms_1").Rows.Count)
                 Assert.Empty(dlg.Messages)
             End Using
-            Dim r = Db.Rows("select fromVal, toVal from Grading where gradingName = ?", "T_forms_1").Rows(0)
-            Assert.Equal({10.5, 9071.5}, {CDbl(r(0)), CDbl(r(1))})
         Finally
             Db.Exec("delete from Grading where gradingName = ?", "T_forms_1")
             Db.Exec("delete from Checks where checkValue in (?, ?)", 10.25, 9071.5)
