@@ -172,9 +172,15 @@ Namespace Global.SoftwareLocker
             Return Nothing
         End Function
 
-        ' The caller's paths are written with backslashes; on Linux they become '/'.
+        ' The caller's paths are written with backslashes, doubled ("\\hr2.dbf"); on Linux they
+        ' become single '/' (Mono takes a leading "//" for a network share).
         Private Function LocalPath(ByVal path As String) As String
-            Return path.Replace("\"c, System.IO.Path.DirectorySeparatorChar)
+            Dim sep As Char = System.IO.Path.DirectorySeparatorChar
+            Dim p As String = path.Replace("\"c, sep)
+            Do While p.Contains(sep & sep)
+                p = p.Replace(sep & sep, sep)
+            Loop
+            Return p
         End Function
 
         ' TripleDES (CBC) with the caller's key; the IV is the first 8 bytes of the key.
