@@ -34,11 +34,18 @@ Public Class StartTests
     End Sub
 
     ' The main window runs the trial check in its Load, so it is opened once for all its checks.
+    ' The account it logs in with is added through User Authentication.
     <Fact>
     Public Sub RightLoginOpensMainWindow()
         Const sqlStatus = "select Status from TrainingDetails where Employee_Id = 'T_start_1'"
-        Db.Exec("insert into Admin1 (User_Type, User_ID, Password) values ('Admin', 'T_start_1', 'T_start_pw')")
         Db.Exec("insert into UserC (User_ID, Name) values ('T_start_1', 'T Start User')")
+        Using accounts As New HRManagement.UserAdmin
+            accounts.Show()
+            accounts.cmbUserID.Text = "T_start_1"
+            accounts.cmbUserType.SelectedItem = "Admin"
+            accounts.txtPassword.Text = "T_start_pw"
+            accounts.btnAdd.PerformClick()
+        End Using
         Db.Exec("insert into TrainingDetails (Id, Employee_Id, Status) values ('T_start_1', 'T_start_1', 'Not Confirmed')")
         Dim login = HRManagement.My.Forms.Login1
         Dim mdi As HRManagement.MDIParent1 = Nothing
