@@ -16,12 +16,7 @@ Public Class SalaryReport
             Dim ds As New DataSet
             da.Fill(ds, "SalPross1")
 
-            Dim rpt As New salre
-            rpt.SetDataSource(ds)
-            Dim obj As New ReportView
-            obj.MdiParent = Me.MdiParent
-            obj.Show()
-            obj.CrystalReportViewer1.ReportSource = rpt
+            ShowReport(Me, New salre, ds)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try

@@ -17,12 +17,7 @@ Public Class TelphoneReport
             Dim ds As New DataSet
             da.Fill(ds, "SalPross1")
 
-            Dim rpt As New ReportDocument
-            rpt.SetDataSource(ds)
-            Dim obj As New ReportView
-            obj.MdiParent = Me.MdiParent
-            obj.Show()
-            obj.CrystalReportViewer1.ReportSource = rpt
+            ShowReport(Me, New ReportDocument, ds)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try

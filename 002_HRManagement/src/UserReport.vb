@@ -8,23 +8,7 @@ Imports CrystalDecisions.CrystalReports.Engine
 Public Class UserReport
 
     Private Sub UserReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The shared connection may already be open, and opening it again would throw.
-        If (Conn.State = ConnectionState.Open) Then
-            Conn.Close()
-        End If
-        Try
-            Conn.Open()
-            Dim CMD As OleDbCommand = New OleDbCommand("select User_ID from UserC order by User_ID", Conn)
-            Dim RD As OleDbDataReader = CMD.ExecuteReader
-            Do While RD.Read
-                cmbEmpID.Items.Add(RD(0))
-            Loop
-            RD.Close()
-        Catch ex As Exception
-            MessageBox.Show(ex.Message)
-        Finally
-            Conn.Close()
-        End Try
+        FillEmployeeIds(cmbEmpID)
     End Sub
 
     Private Sub btnShow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShow.Click
@@ -44,12 +28,7 @@ Public Class UserReport
                 da3.SelectCommand.Parameters.AddWithValue("?", cmbEmpID.Text)
                 da3.Fill(ds, "Memo")
 
-                Dim rpt As New ReportDocument
-                rpt.SetDataSource(ds)
-                Dim obj As New ReportView
-                obj.MdiParent = Me.MdiParent
-                obj.Show()
-                obj.CrystalReportViewer1.ReportSource = rpt
+                ShowReport(Me, New ReportDocument, ds)
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
             End Try
