@@ -142,6 +142,7 @@ Partial Class SalaryProcessing
         '
         Me.TextBox28.Location = New System.Drawing.Point(110, 5)
         Me.TextBox28.Name = "TextBox28"
+        Me.TextBox28.Text = "0"
         Me.TextBox28.Size = New System.Drawing.Size(70, 20)
         Me.TextBox28.TabIndex = 2
         '
@@ -157,6 +158,7 @@ Partial Class SalaryProcessing
         '
         Me.TextBox29.Location = New System.Drawing.Point(110, 31)
         Me.TextBox29.Name = "TextBox29"
+        Me.TextBox29.Text = "0"
         Me.TextBox29.Size = New System.Drawing.Size(70, 20)
         Me.TextBox29.TabIndex = 4
         '
@@ -172,6 +174,7 @@ Partial Class SalaryProcessing
         '
         Me.TextBox30.Location = New System.Drawing.Point(110, 57)
         Me.TextBox30.Name = "TextBox30"
+        Me.TextBox30.Text = "0"
         Me.TextBox30.Size = New System.Drawing.Size(70, 20)
         Me.TextBox30.TabIndex = 6
         '
@@ -196,6 +199,7 @@ Partial Class SalaryProcessing
         '
         Me.TextBox22.Location = New System.Drawing.Point(110, 83)
         Me.TextBox22.Name = "TextBox22"
+        Me.TextBox22.Text = "0"
         Me.TextBox22.Size = New System.Drawing.Size(70, 20)
         Me.TextBox22.TabIndex = 9
         '
@@ -240,6 +244,7 @@ Partial Class SalaryProcessing
         '
         Me.TextBox40.Location = New System.Drawing.Point(110, 5)
         Me.TextBox40.Name = "TextBox40"
+        Me.TextBox40.Text = "0"
         Me.TextBox40.Size = New System.Drawing.Size(130, 20)
         Me.TextBox40.TabIndex = 13
         '
@@ -255,6 +260,7 @@ Partial Class SalaryProcessing
         '
         Me.TextBox41.Location = New System.Drawing.Point(110, 31)
         Me.TextBox41.Name = "TextBox41"
+        Me.TextBox41.Text = "0"
         Me.TextBox41.Size = New System.Drawing.Size(130, 20)
         Me.TextBox41.TabIndex = 15
         '
@@ -270,6 +276,7 @@ Partial Class SalaryProcessing
         '
         Me.TextBox42.Location = New System.Drawing.Point(110, 57)
         Me.TextBox42.Name = "TextBox42"
+        Me.TextBox42.Text = "0"
         Me.TextBox42.Size = New System.Drawing.Size(130, 20)
         Me.TextBox42.TabIndex = 17
         '
@@ -285,6 +292,7 @@ Partial Class SalaryProcessing
         '
         Me.TextBox35.Location = New System.Drawing.Point(110, 83)
         Me.TextBox35.Name = "TextBox35"
+        Me.TextBox35.Text = "0"
         Me.TextBox35.Size = New System.Drawing.Size(130, 20)
         Me.TextBox35.TabIndex = 19
         '
@@ -300,6 +308,7 @@ Partial Class SalaryProcessing
         '
         Me.TextBox39.Location = New System.Drawing.Point(110, 109)
         Me.TextBox39.Name = "TextBox39"
+        Me.TextBox39.Text = "0"
         Me.TextBox39.Size = New System.Drawing.Size(130, 20)
         Me.TextBox39.TabIndex = 21
         '
@@ -755,6 +764,7 @@ Partial Class SalaryProcessing
         '
         Me.TextBox36.Location = New System.Drawing.Point(610, 280)
         Me.TextBox36.Name = "TextBox36"
+        Me.TextBox36.Text = "0"
         Me.TextBox36.Size = New System.Drawing.Size(80, 20)
         Me.TextBox36.TabIndex = 77
         '
@@ -770,6 +780,7 @@ Partial Class SalaryProcessing
         '
         Me.TextBox37.Location = New System.Drawing.Point(610, 306)
         Me.TextBox37.Name = "TextBox37"
+        Me.TextBox37.Text = "0"
         Me.TextBox37.Size = New System.Drawing.Size(80, 20)
         Me.TextBox37.TabIndex = 79
         '
@@ -785,6 +796,7 @@ Partial Class SalaryProcessing
         '
         Me.TextBox38.Location = New System.Drawing.Point(610, 332)
         Me.TextBox38.Name = "TextBox38"
+        Me.TextBox38.Text = "0"
         Me.TextBox38.Size = New System.Drawing.Size(80, 20)
         Me.TextBox38.TabIndex = 81
         '
@@ -800,6 +812,7 @@ Partial Class SalaryProcessing
         '
         Me.TextBox43.Location = New System.Drawing.Point(610, 358)
         Me.TextBox43.Name = "TextBox43"
+        Me.TextBox43.Text = "0"
         Me.TextBox43.Size = New System.Drawing.Size(80, 20)
         Me.TextBox43.TabIndex = 83
         '
