@@ -14,25 +14,28 @@ Public Module Module1
     ' The employee whose job description frmPrintJobDescription prints.
     Public empId As String = ""
 
-    ''' <summary>Fills a list with every employee id (the report screens' employee choice).</summary>
-    Public Sub FillEmployeeIds(ByVal list As ComboBox)
-        ' The shared connection may already be open, and opening it again would throw.
-        If (Conn.State = ConnectionState.Open) Then
-            Conn.Close()
-        End If
+    ''' <summary>
+    ''' Fills a list from the first column of a query with one "?" parameter per value. The
+    ''' drop-downs run it on every opening, so entries added meanwhile in the master forms appear.
+    ''' </summary>
+    Public Sub FillList(ByVal list As ComboBox, ByVal sql As String, ByVal ParamArray values() As Object)
+        If (Conn.State = ConnectionState.Open) Then Conn.Close()
         Try
             Conn.Open()
-            Dim CMD As OleDbCommand = New OleDbCommand("select User_ID from UserC order by User_ID", Conn)
-            Dim RD As OleDbDataReader = CMD.ExecuteReader
-            Do While RD.Read
-                list.Items.Add(RD(0))
-            Loop
-            RD.Close()
+            Dim cmd As New OleDbCommand(sql, Conn)
+            For Each v As Object In values
+                cmd.Parameters.AddWithValue("?", v)
+            Next
+            Dim Dr As OleDbDataReader = cmd.ExecuteReader()
+            list.Items.Clear()
+            While Dr.Read
+                list.Items.Add(Dr.Item(0))
+            End While
+            Dr.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
-        Finally
-            Conn.Close()
         End Try
+        Conn.Close()
     End Sub
 
     ''' <summary>Gives the report its data and shows it in a ReportView beside the caller.</summary>

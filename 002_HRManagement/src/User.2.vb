@@ -393,26 +393,6 @@ Partial Public Class User
         Return True
     End Function
 
-    ''' <summary>
-    ''' Fills a list from the first column of a query. It runs on every drop-down, so entries
-    ''' added meanwhile in the master forms appear without reopening this form.
-    ''' </summary>
-    Private Sub FillList(ByVal cmb As ComboBox, ByVal sql As String, ByVal ParamArray values() As Object)
-        If (Conn.State = ConnectionState.Open) Then Conn.Close()
-        Try
-            Conn.Open()
-            Dim Dr As OleDbDataReader = Command(sql, values).ExecuteReader()
-            cmb.Items.Clear()
-            While Dr.Read
-                cmb.Items.Add(Dr.Item(0))
-            End While
-            Dr.Close()
-        Catch ex As Exception
-            MessageBox.Show(ex.Message)
-        End Try
-        Conn.Close()
-    End Sub
-
     Private Sub cmbReportingTo_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbReportingTo.DropDown
         FillList(cmbReportingTo, "select User_ID from UserC")
     End Sub
