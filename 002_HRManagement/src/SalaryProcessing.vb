@@ -169,6 +169,11 @@ Partial Public Class SalaryProcessing
 
     Private Sub Calculate()
         CalcOTRate()
+        CalcTotals()
+    End Sub
+
+    ' All but the OT rate, which Save keeps as the user typed it.
+    Private Sub CalcTotals()
         CalcOTAmount()
         CalcAddTotal()
         CalcDedTotal()
@@ -269,7 +274,7 @@ Partial Public Class SalaryProcessing
         End If
         If Conn.State = ConnectionState.Open Then Conn.Close()
         Try
-            Calculate()
+            CalcTotals()
             Conn.Open()
             Dim Cmd As New OleDbCommand("insert into SalPross1 (Emply_ID,Name,Branch,Department,Profession,Basic,Housing,Food,Conveyance,OTher,SalaryDate,AddTotal,Loan,Telephone,SalaryAdvance,Others,DedTotal,OTHours,OTRate,Amount,Bonus,Commision,NetPay,Opening,Taken,Paid,Closing) values (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", Conn)
             Cmd.Parameters.AddWithValue("?", ComboBox1.Text)

@@ -294,6 +294,10 @@ Partial Public Class User
         Finally
             ClassLibrary1.Class1.conn.Close()
         End Try
+        ' These lists are otherwise filled only when they open, and under Mono a list that is
+        ' empty when it opens shows nothing on that first click.
+        cmbReportingTo_DropDown(Me, EventArgs.Empty)
+        cmbLanguage_DropDown(Me, EventArgs.Empty)
 
     End Sub
 
@@ -481,9 +485,10 @@ Partial Public Class User
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
-        Do While DataGridView2.SelectedRows.Count > 0
-            DataGridView2.Rows.Remove(DataGridView2.SelectedRows(0))
-        Loop
+        ' The rows selected now: removing one selects the next, which must stay.
+        For Each r As DataGridViewRow In DataGridView2.SelectedRows.Cast(Of DataGridViewRow)().ToList()
+            DataGridView2.Rows.Remove(r)
+        Next
     End Sub
 
     ' Hidden; called by Submit (Button14), which shows the message.

@@ -75,7 +75,7 @@ Public Class frmRecommentation
             Try
                 ' Every matching row overwrites the text, so the last row read wins. If none
                 ' match, cmbGrading stays empty and Print asks for a grading.
-                rdr = obj.getData("select gradingName from Grading where fromVal >= " & actual & " and toVal <= " & actual & "")
+                rdr = obj.getData("select gradingName from Grading where fromVal <= " & actual & " and toVal >= " & actual & "")
                 While rdr.Read()
                     Me.cmbGrading.Text = rdr(0)
                 End While

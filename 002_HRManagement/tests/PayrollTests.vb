@@ -91,17 +91,20 @@ Public Class PayrollTests
                 f.Button16.PerformClick()
                 Assert.Equal("0", f.TextBox36.Text)
                 SetFigures(f, "1000", "500", "300")
+                f.Button2.PerformClick()
+                f.TextBox32.Text = "15"     ' typed over the proposed rate
+                Dim shown = f.TextBox22.Text
                 f.DateTimePicker2.Value = #1/31/2024#
                 f.Button11.PerformClick()
                 SetFigures(f, "1200", "0", "400")
                 f.DateTimePicker2.Value = #2/29/2024#
                 f.Button11.PerformClick()
                 Assert.Equal({"Records Are Entered", "Records Are Entered"}, dlg.Messages.ToArray())
-                Dim t = Db.Rows("select SalaryDate,Name,Branch,AddTotal,DedTotal,Amount,NetPay,Closing from SalPross1 where Emply_ID = ? order by SalaryDate", "T_Payroll_1")
+                Dim t = Db.Rows("select SalaryDate,Name,Branch,AddTotal,DedTotal,OTRate,Amount,NetPay,Closing from SalPross1 where Emply_ID = ? order by SalaryDate", "T_Payroll_1")
                 Assert.Equal(2, t.Rows.Count)
                 Assert.Equal(#1/31/2024#, CDate(t.Rows(0)(0)))
-                Assert.Equal({"Name T_Payroll_1", "Main", "4350", "375", "123.3", "4248.3", "1200"}, t.Rows(0).ItemArray.Skip(1).Select(Function(v) CStr(v)).ToArray())
-                Assert.Equal("800", CStr(t.Rows(1)(7)))
+                Assert.Equal({"Name T_Payroll_1", "Main", "4350", "375", "15", "150", shown, "1200"}, t.Rows(0).ItemArray.Skip(1).Select(Function(v) CStr(v)).ToArray())
+                Assert.Equal("800", CStr(t.Rows(1)(8)))
                 f.Button16.PerformClick()
                 Assert.Equal("800", f.TextBox36.Text)
             End Using

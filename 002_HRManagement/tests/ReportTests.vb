@@ -112,15 +112,15 @@ Public Class ReportTests
     <Fact>
     Public Sub RecommentationGradesPrintsAndSubmits()
         AddEmployees()
-        Db.Exec("insert into Appraisal (Employee_Id, Slno, Actual, max, min) values (?,1,12.5,20,5), (?,2,7.25,10,2), (?,1,50,50,50)", E1, E1, E2)
-        Db.Exec("insert into Grading values ('T_reports_G', 19.75, 19.75)")
+        Db.Exec("insert into Appraisal (Employee_Id, Slno, Actual, max, min) values (?,1,50,60,25), (?,2,5.5,10,2), (?,1,50,50,50)", E1, E1, E2)
+        Db.Exec("insert into Grading values ('T_reports_L', 0, 49.99), ('T_reports_G', 50, 79.99)")
         Db.Exec("insert into Prof values ('T_reports_P')")
         Db.Exec("insert into Department values ('T_reports_D')")
         Try
             HRManagement.Module1.tmpStrID = E1
             Using dlg As New Dialogs, f As New HRManagement.frmRecommentation
                 f.Show()
-                Assert.Equal({"19.75", "30.00", "7.00"}, {f.txtActual.Text, f.txtMax.Text, f.txtMin.Text})
+                Assert.Equal({"55.50", "70.00", "27.00"}, {f.txtActual.Text, f.txtMax.Text, f.txtMin.Text})
                 Assert.Equal("T_reports_G", f.cmbGrading.Text)
                 Assert.Equal("One", f.txtName.Text)
 

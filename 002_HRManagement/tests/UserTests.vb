@@ -10,6 +10,7 @@ Public Class UserTests
         Db.Exec("delete from JobChange where Employee_Id like 'T_User_%'")
         Db.Exec("delete from Document where Document like 'T_User_%'")
         Db.Exec("delete from CosExpences where Expences like 'T_User_%'")
+        Db.Exec("delete from Language where Language like 'T_User_%'")
     End Sub
 
     ' Opens a drop-down list as the user does, which fills it, and picks an item.
@@ -22,18 +23,30 @@ Public Class UserTests
     <Fact>
     Public Sub SubmitCreatesEmployeesWithEarningsAndDocuments()
         Db.Exec("insert into Document (Document) values ('T_User_Passport')")
+        Db.Exec("insert into UserC (User_ID, Name) values ('T_User_0', 'Manager')")
+        Db.Exec("insert into Language (Language) values ('T_User_Lang')")
         Try
             Using dlg As New Dialogs, f As New HRManagement.User
                 f.Show()
+                ' Lists hold their entries before their first opening.
+                Assert.Contains("T_User_0", f.cmbReportingTo.Items.Cast(Of Object).Select(Function(v) CStr(v)))
+                Assert.Contains("T_User_Lang", f.cmbLanguage.Items.Cast(Of Object).Select(Function(v) CStr(v)))
                 f.TextBox1.Text = "T_User_1"
                 f.TextBox2.Text = "First Tester"
                 f.ComboBox1.SelectedItem = "Working"
                 f.txtTimes.Text = "2"
                 f.Button8.PerformClick()
                 Pick(f.cmbDocType, "T_User_Passport")
-                f.txtRef.Text = "P123"
                 f.cmbStatus.SelectedItem = "With HR"
-                f.btnAd.PerformClick()
+                For Each ref In {"P1", "P2", "P3"}
+                    f.txtRef.Text = ref
+                    f.btnAd.PerformClick()
+                Next
+                f.DataGridView2.CurrentCell = f.DataGridView2.Rows(1).Cells(0)    ' as a click on the row
+                f.DataGridView2.ClearSelection()
+                f.DataGridView2.Rows(1).Selected = True
+                f.btnDelete.PerformClick()
+                Assert.Equal(2, f.DataGridView2.Rows.Count)
                 f.Button10.PerformClick()
                 f.TextBox13.Text = "3000" : f.TextBox14.Text = "500" : f.TextBox15.Text = "200"
                 f.TextBox16.Text = "100" : f.TextBox17.Text = "50"
@@ -48,14 +61,15 @@ Public Class UserTests
 
                 Assert.Equal({"Records Are Entered", "Records Are Entered"}, dlg.Messages.ToArray())
                 Dim u = Db.Rows("select User_ID,Name,Status,times,HOD from UserC where User_ID like 'T_User_%' order by User_ID")
-                Assert.Equal(2, u.Rows.Count)
-                Assert.Equal({"T_User_1", "First Tester", "Working", "2", ""}, u.Rows(0).ItemArray.Select(Function(v) Convert.ToString(v)).ToArray())
-                Assert.Equal({"T_User_2", "Second Tester", "Working", "", "T_User_1"}, u.Rows(1).ItemArray.Select(Function(v) Convert.ToString(v)).ToArray())
+                Assert.Equal(3, u.Rows.Count)
+                Assert.Equal({"T_User_1", "First Tester", "Working", "2", ""}, u.Rows(1).ItemArray.Select(Function(v) Convert.ToString(v)).ToArray())
+                Assert.Equal({"T_User_2", "Second Tester", "Working", "", "T_User_1"}, u.Rows(2).ItemArray.Select(Function(v) Convert.ToString(v)).ToArray())
                 Dim ea = Db.Rows("select Basic,Housing,Transport,Fuel,Other,NetAmt,Daily,PaymentType from Earning where User_ID = 'T_User_1'")
                 Assert.Equal({"3000", "500", "200", "100", "50", "3850", "98.63", ""}, ea.Rows(0).ItemArray.Select(Function(v) Convert.ToString(v)).ToArray())
-                Dim d = Db.Rows("select User_ID,Name,Doc_type,Ref_No,IssueDate,status from UserDoc where User_ID like 'T_User_%'")
-                Assert.Equal(1, d.Rows.Count)
-                Assert.Equal({"T_User_1", "First Tester", "T_User_Passport", "P123", f.DtIssu.Text, "With HR"}, d.Rows(0).ItemArray.Select(Function(v) Convert.ToString(v)).ToArray())
+                Dim d = Db.Rows("select User_ID,Name,Doc_type,Ref_No,IssueDate,status from UserDoc where User_ID like 'T_User_%' order by Ref_No")
+                Assert.Equal(2, d.Rows.Count)
+                Assert.Equal({"T_User_1", "First Tester", "T_User_Passport", "P1", f.DtIssu.Text, "With HR"}, d.Rows(0).ItemArray.Select(Function(v) Convert.ToString(v)).ToArray())
+                Assert.Equal("P3", d.Rows(1)(3))
             End Using
         Finally
             Cleanup()
