@@ -1,5 +1,3 @@
-Imports System.Data.OleDb
-
 ''' <summary>
 ''' A one-column master list (departments, banks, ...): shows the names in the table, adds a typed
 ''' name and deletes the selected one. Each master form names its table, column and title.
@@ -21,30 +19,14 @@ Public Class ListMaster
     End Sub
 
     Private Sub FillList()
-        If (Conn.State = ConnectionState.Open) Then Conn.Close()
-        Conn.Open()
-        Try
-            Dim cmd As New OleDbCommand("select " & columnName & " from " & tableName, Conn)
-            Dim Dr As OleDbDataReader = cmd.ExecuteReader()
-            lstNames.Items.Clear()
-            While Dr.Read
-                lstNames.Items.Add(Dr.Item(0))
-            End While
-            Dr.Close()
-        Catch ex As Exception
-            MessageBox.Show(ex.Message)
-        Finally
-            Conn.Close()
-        End Try
+        Module1.FillList(lstNames.Items, "select " & columnName & " from " & tableName)
     End Sub
 
     Private Sub Execute(ByVal sql As String, ByVal value As String)
         If (Conn.State = ConnectionState.Open) Then Conn.Close()
         Conn.Open()
         Try
-            Dim cmd As New OleDbCommand(sql, Conn)
-            cmd.Parameters.AddWithValue("?", value)
-            cmd.ExecuteNonQuery()
+            Command(sql, value).ExecuteNonQuery()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally

@@ -15,21 +15,29 @@ Public Module Module1
     Public empId As String = ""
 
     ''' <summary>
-    ''' Fills a list from the first column of a query with one "?" parameter per value. The
-    ''' drop-downs run it on every opening, so entries added meanwhile in the master forms appear.
+    ''' A command on Conn with one "?" parameter per value, in placeholder order.
     ''' </summary>
-    Public Sub FillList(ByVal list As ComboBox, ByVal sql As String, ByVal ParamArray values() As Object)
+    Public Function Command(ByVal sql As String, ByVal ParamArray values() As Object) As OleDbCommand
+        Dim cmd As New OleDbCommand(sql, Conn)
+        For Each v As Object In values
+            cmd.Parameters.AddWithValue("?", v)
+        Next
+        Return cmd
+    End Function
+
+    ''' <summary>
+    ''' Fills the items of a list from the first column of a query with one "?" parameter per
+    ''' value. The drop-downs run it on every opening, so entries added meanwhile in the master
+    ''' forms appear.
+    ''' </summary>
+    Public Sub FillList(ByVal items As IList, ByVal sql As String, ByVal ParamArray values() As Object)
         If (Conn.State = ConnectionState.Open) Then Conn.Close()
         Try
             Conn.Open()
-            Dim cmd As New OleDbCommand(sql, Conn)
-            For Each v As Object In values
-                cmd.Parameters.AddWithValue("?", v)
-            Next
-            Dim Dr As OleDbDataReader = cmd.ExecuteReader()
-            list.Items.Clear()
+            Dim Dr As OleDbDataReader = Command(sql, values).ExecuteReader()
+            items.Clear()
             While Dr.Read
-                list.Items.Add(Dr.Item(0))
+                items.Add(Dr.Item(0))
             End While
             Dr.Close()
         Catch ex As Exception

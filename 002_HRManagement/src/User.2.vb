@@ -361,17 +361,6 @@ Partial Public Class User
         End Try
     End Sub
 
-    ''' <summary>
-    ''' A command on the open Conn with one "?" parameter per value, in placeholder order.
-    ''' </summary>
-    Private Function Command(ByVal sql As String, ByVal ParamArray values() As Object) As OleDbCommand
-        Dim cmd As New OleDbCommand(sql, Conn)
-        For Each v As Object In values
-            cmd.Parameters.AddWithValue("?", v)
-        Next
-        Return cmd
-    End Function
-
     Private Function Exists(ByVal sql As String, ByVal ParamArray values() As Object) As Boolean
         Dim Dr As OleDbDataReader = Command(sql, values).ExecuteReader()
         Exists = Dr.HasRows
@@ -398,19 +387,19 @@ Partial Public Class User
     End Function
 
     Private Sub cmbReportingTo_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbReportingTo.DropDown
-        FillList(cmbReportingTo, "select User_ID from UserC")
+        FillList(cmbReportingTo.Items, "select User_ID from UserC")
     End Sub
 
     Private Sub cmbDocType_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbDocType.DropDown
-        FillList(cmbDocType, "select Document  From Document")
+        FillList(cmbDocType.Items, "select Document  From Document")
     End Sub
 
     Private Sub ComboBox14_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox14.DropDown
-        FillList(ComboBox14, "select distinct Qualification  From Qualification")
+        FillList(ComboBox14.Items, "select distinct Qualification  From Qualification")
     End Sub
 
     Private Sub cmbLanguage_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbLanguage.DropDown
-        FillList(cmbLanguage, "select distinct Language  From Language")
+        FillList(cmbLanguage.Items, "select distinct Language  From Language")
     End Sub
 
     ' The "..." buttons open the master form of the list beside them.
@@ -513,7 +502,7 @@ Partial Public Class User
     ' Earnings: a revision (SalaryMaster) is the User ID followed by the short date, as the Salary
     ' Master form makes it. Button26 and Button27 are hidden.
     Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
-        FillList(ComboBox16, "select Revision from SalaryMaster where UserID = ?", TextBox1.Text)
+        FillList(ComboBox16.Items, "select Revision from SalaryMaster where UserID = ?", TextBox1.Text)
     End Sub
 
     Private Sub ComboBox16_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox16.SelectedIndexChanged

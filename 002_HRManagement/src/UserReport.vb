@@ -8,7 +8,7 @@ Imports CrystalDecisions.CrystalReports.Engine
 Public Class UserReport
 
     Private Sub UserReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        FillList(cmbEmpID, "select User_ID from UserC order by User_ID")
+        FillList(cmbEmpID.Items, "select User_ID from UserC order by User_ID")
     End Sub
 
     Private Sub btnShow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShow.Click
