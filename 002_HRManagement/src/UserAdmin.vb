@@ -3,20 +3,7 @@ Imports System.Data.OleDb
 Public Class UserAdmin
 
     Private Sub UserAdmin_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If (Conn.State = ConnectionState.Open) Then Conn.Close()
-        Conn.Open()
-        Try
-            Dim cmd As New OleDbCommand("select User_ID from UserC", Conn)
-            Dim Dr As OleDbDataReader = cmd.ExecuteReader()
-            While Dr.Read
-                cmbUserID.Items.Add(Dr.Item(0))
-            End While
-            Dr.Close()
-        Catch ex As Exception
-            MessageBox.Show(ex.Message)
-        Finally
-            Conn.Close()
-        End Try
+        FillList(cmbUserID.Items, "select User_ID from UserC")
         FillGrid()
     End Sub
 
