@@ -85,6 +85,7 @@ Public Class AdminDocument
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If ComboBox1.SelectedItem Is Nothing Then Exit Sub
 
         If Conn.State = ConnectionState.Open Then Conn.Close()
         Dim cmd As New OleDbCommand
@@ -300,6 +301,7 @@ Public Class AdminDocument
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If ComboBox1.SelectedItem Is Nothing Then Exit Sub
         If Conn.State = ConnectionState.Open Then Conn.Close()
         Dim cmdupd As New OleDbCommand, cmd1 As OleDbCommand
         Dim er1 As OleDbDataReader
