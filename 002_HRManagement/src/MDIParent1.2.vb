@@ -279,6 +279,7 @@ Partial Public Class MDIParent1
 
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
+            Conn.Close()
 
         End Try
 
@@ -290,46 +291,49 @@ Partial Public Class MDIParent1
         cmds = New OleDb.OleDbCommand("select User_Creation,User_Authentication,Permission_Setting,New_Settings,Leave_Application, Leave_Processing, Document_Application, Document_Processing, Loan_Application, Loan_Processing, Memos,Post_Vacancy,Job_Process,Final_Settlement,Change_Password,Salary_Processing,Salary_Advance,Telephone_Deduction,Time_Sheet, User_Report, Salary_Advance_Report, Loan_Report, Telephone_Deduction_Report, Salary_Report, Salary_Slip, Salary_Search, Bank_Transaction  from permission where User_ID = ?", Conn)
         cmds.Parameters.AddWithValue("@User_ID", If(tempvalue, ""))
         Dim reader1 As OleDb.OleDbDataReader = cmds.ExecuteReader
+        Try
 
 
-        ' With several matching rows the last one wins. With none, every flag keeps its empty
-        ' string.
-        While reader1.Read()
-            addval1 = reader1.GetString(0)
-            addval2 = reader1.GetString(1)
-            eledit1 = reader1.GetString(2)
-            eledit2 = reader1.GetString(3)
-            nursire1 = reader1.GetString(4)
-            nursire2 = reader1.GetString(5)
-            docdoc1 = reader1.GetString(6)
-            docdoc2 = reader1.GetString(7)
-            appoint1 = reader1.GetString(8)
-            appoint2 = reader1.GetString(9)
-            memosend1 = reader1.GetString(10)
-            memosend2 = reader1.GetString(11)
-            wizard1 = reader1.GetString(12)
-            wizard2 = reader1.GetString(13)
-            ECG1 = reader1.GetString(14)
-            Audiogram1 = reader1.GetString(15)
-            Audio = reader1.GetString(16)
-            ECGTra = reader1.GetString(17)
-            inbox = reader1.GetString(18)
-            astup = reader1.GetString(19)
-            acstup = reader1.GetString(20)
-            AudTra = reader1.GetString(21)
-            ecgsend = reader1.GetString(22)
-            date9 = reader1.GetString(23)
-            boxfrom = reader1.GetString(24)
-            sentfrom = reader1.GetString(25)
-            archive = reader1.GetString(26)
-        End While
+            ' With several matching rows the last one wins. With none, every flag keeps its empty
+            ' string.
+            While reader1.Read()
+                addval1 = reader1.GetString(0)
+                addval2 = reader1.GetString(1)
+                eledit1 = reader1.GetString(2)
+                eledit2 = reader1.GetString(3)
+                nursire1 = reader1.GetString(4)
+                nursire2 = reader1.GetString(5)
+                docdoc1 = reader1.GetString(6)
+                docdoc2 = reader1.GetString(7)
+                appoint1 = reader1.GetString(8)
+                appoint2 = reader1.GetString(9)
+                memosend1 = reader1.GetString(10)
+                memosend2 = reader1.GetString(11)
+                wizard1 = reader1.GetString(12)
+                wizard2 = reader1.GetString(13)
+                ECG1 = reader1.GetString(14)
+                Audiogram1 = reader1.GetString(15)
+                Audio = reader1.GetString(16)
+                ECGTra = reader1.GetString(17)
+                inbox = reader1.GetString(18)
+                astup = reader1.GetString(19)
+                acstup = reader1.GetString(20)
+                AudTra = reader1.GetString(21)
+                ecgsend = reader1.GetString(22)
+                date9 = reader1.GetString(23)
+                boxfrom = reader1.GetString(24)
+                sentfrom = reader1.GetString(25)
+                archive = reader1.GetString(26)
+            End While
 
-        reader1.Close()
+        Finally
+            reader1.Close()
 
-        ' The command is disposed here. The reader was already closed above.
-        cmds.Dispose()
+            ' The command is disposed here. The reader was already closed above.
+            cmds.Dispose()
 
-        Conn.Close()
+            Conn.Close()
+        End Try
 
 
     End Sub
@@ -916,7 +920,7 @@ Partial Public Class MDIParent1
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
             ' Class1.conn is shared, so closing it here affects any other user of that connection.
             ClassLibrary1.Class1.conn.Close()
 
