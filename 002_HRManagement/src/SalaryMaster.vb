@@ -23,8 +23,11 @@ Public Class SalaryMaster
             Do While RD.Read
                 C1.Items.Add(RD(0))
             Loop
+            RD.Close()
         Catch MyEx As Exception
             MsgBox(MyEx.ToString)
+        Finally
+            Conn.Close()
         End Try
     End Sub
 
