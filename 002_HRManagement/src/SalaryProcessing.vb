@@ -98,9 +98,14 @@ Partial Public Class SalaryProcessing
             Cmd6.Parameters.AddWithValue("?", Convert.ToString(ComboBox1.SelectedItem))
             Dim Dr6 As OleDbDataReader
             Dr6 = Cmd6.ExecuteReader
+            TextBox4.Text = ""
+            TextBox5.Text = ""
+            TextBox6.Text = ""
+            TextBox7.Text = ""
+            TextBox8.Text = ""
             Do While Dr6.Read = True
-                ' Earnings are loaded separately, so an ID with no Earning row shows the previous
-                ' employee's amounts next to the new employee's name.
+                ' Earnings are loaded separately, so an ID with no Earning row leaves the
+                ' amount fields empty.
                 TextBox4.Text = Dr6(0)
                 TextBox5.Text = Dr6(1)
                 TextBox6.Text = Dr6(2)
