@@ -94,8 +94,8 @@ Public Class Salary_Processing
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim i, a, b, c, d, f, g, h, j, k, l, m, n As Integer
-        Dim xb, xc, xd, xf As Double
+        Dim i, f, g, h, j, k, l, m, n As Integer
+        Dim a, b, c, d, xb, xc, xd, xf As Double
 
         ' Each row is matched by index across all four grids, not by User_ID. Edited day counts go
         ' through CInt, which rounds to even, so 2.5 becomes 2.
@@ -111,24 +111,24 @@ Public Class Salary_Processing
             f = g + j + m + l
 
             ' Housing is not read here. DataGridView3 keeps the loaded Housing and adds it to the
-            ' total unprorated. CInt throws if an amount is DBNull.
-            c = CInt(DataGridView1.Item(1, i).Value)
-            a = CInt(DataGridView1.Item(3, i).Value)
-            b = CInt(DataGridView1.Item(4, i).Value)
-            d = CInt(DataGridView1.Item(5, i).Value)
-            ' VB "/" on integers yields Double, so n = 0 gives Infinity or NaN instead of an
-            ' error. Example: Basic 3000, n = 30, f = 28 gives 3000 / 30 * 28 = 2800.
-            xb = (c / n) * f
-            xc = (a / n) * f
-            xd = (b / n) * f
-            xf = (d / n) * f
+            ' total unprorated. CDbl throws if an amount is DBNull.
+            c = CDbl(DataGridView1.Item(1, i).Value)
+            a = CDbl(DataGridView1.Item(3, i).Value)
+            b = CDbl(DataGridView1.Item(4, i).Value)
+            d = CDbl(DataGridView1.Item(5, i).Value)
+            ' When n = 0 the prorated amounts are 0. Example: Basic 3000, n = 30, f = 28 gives
+            ' 3000 / 30 * 28 = 2800.
+            xb = If(n = 0, 0.0, (c / n) * f)
+            xc = If(n = 0, 0.0, (a / n) * f)
+            xd = If(n = 0, 0.0, (b / n) * f)
+            xf = If(n = 0, 0.0, (d / n) * f)
             DataGridView3.Item(1, i).Value = xb.ToString
             DataGridView3.Item(3, i).Value = xc.ToString
             DataGridView3.Item(4, i).Value = xd.ToString
             DataGridView3.Item(5, i).Value = xf.ToString
             ' The prorated values are stored as strings and parsed back with the current culture
             ' before summing.
-            DataGridView3.Item(6, i).Value = Convert.ToDouble(DataGridView3.Item(1, i).Value) + Convert.ToDouble(DataGridView3.Item(2, i).Value) + Convert.ToDouble(DataGridView3.Item(3, i).Value) + Convert.ToDouble(DataGridView3.Item(4, i).Value) + Convert.ToDouble(DataGridView3.Item(5, i).Value)
+            DataGridView3.Item(6, i).Value = Convert.ToDouble(DataGridView3.Item(1, i).Value) + If(IsDBNull(DataGridView3.Item(2, i).Value), 0.0, Convert.ToDouble(DataGridView3.Item(2, i).Value)) + Convert.ToDouble(DataGridView3.Item(3, i).Value) + Convert.ToDouble(DataGridView3.Item(4, i).Value) + Convert.ToDouble(DataGridView3.Item(5, i).Value)
             DataGridView4.Item(5, i).Value = Convert.ToDouble(DataGridView4.Item(1, i).Value) + Convert.ToDouble(DataGridView4.Item(2, i).Value) + Convert.ToDouble(DataGridView4.Item(3, i).Value) + Convert.ToDouble(DataGridView4.Item(4, i).Value)
         Next
     End Sub
