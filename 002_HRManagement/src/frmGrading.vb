@@ -59,8 +59,13 @@ Public Class frmGrading
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
-        bm.RemoveAt(bm.Position)
-        sda.Update(ds, "Grading")
+        If bm.Position < 0 Then Exit Sub
+        Try
+            bm.RemoveAt(bm.Position)
+            sda.Update(ds, "Grading")
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
 
     End Sub
 
@@ -73,8 +78,16 @@ Public Class frmGrading
         Dim dr As DataRow, dTable As DataTable
         dTable = ds.Tables("Grading")
         ' The values must follow that same column order.
-        dr = dTable.Rows.Add(New Object() {txtGrading.Text, cmbFrom.Value, cmbTo.Value})
-        sda.Update(ds, "Grading")
+        dr = Nothing
+        Try
+            dr = dTable.Rows.Add(New Object() {txtGrading.Text, cmbFrom.Value, cmbTo.Value})
+            sda.Update(ds, "Grading")
+        Catch ex As Exception
+            If dr IsNot Nothing AndAlso dr.RowState <> DataRowState.Detached Then
+                dTable.Rows.Remove(dr)
+            End If
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
@@ -82,6 +95,10 @@ Public Class frmGrading
     End Sub
 
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
-        sda.Update(ds, "Grading")
+        Try
+            sda.Update(ds, "Grading")
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 End Class
