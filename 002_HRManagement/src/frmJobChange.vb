@@ -58,9 +58,9 @@ Public Class frmJobChange
             cmbEmpID.Focus()
         Else
             Dim cls As New Class1
-            ' Keyed only by Employee_Id, so every JobChange row for that employee is marked, not
-            ' just the one submitted to this approver.
-            cls.updateData("update JobChange set SubmittedTo = 'Approved' where Employee_Id = '" + Replace(cmbEmpID.Text, "'", "''") + "'")
+            ' Keyed by Employee_Id and this approver, so only the JobChange rows submitted to this
+            ' approver are marked.
+            cls.updateData("update JobChange set SubmittedTo = 'Approved' where Employee_Id = '" + Replace(cmbEmpID.Text, "'", "''") + "' and SubmittedTo = '" + Replace(tempvalue, "'", "''") + "'")
             MessageBox.Show("Job Change Approved For Employee With ID " + cmbEmpID.Text, "HRMS", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Dim userForm As New User
             userForm.MdiParent = Me.MdiParent
@@ -84,7 +84,7 @@ Public Class frmJobChange
             cmbEmpID.Focus()
         Else
             Dim cls As New Class1
-            cls.updateData("update JobChange set SubmittedTo = 'Rejected' where Employee_Id = '" + Replace(cmbEmpID.Text, "'", "''") + "'")
+            cls.updateData("update JobChange set SubmittedTo = 'Rejected' where Employee_Id = '" + Replace(cmbEmpID.Text, "'", "''") + "' and SubmittedTo = '" + Replace(tempvalue, "'", "''") + "'")
             MessageBox.Show("Job Change Rejected For Employee With ID " + cmbEmpID.Text, "HRMS", MessageBoxButtons.OK, MessageBoxIcon.Information)
             cmbEmpID.SelectedIndex = -1
         End If
@@ -124,7 +124,7 @@ Public Class frmJobChange
             Dim cls As New Class1
             Dim dr As OleDbDataReader = Nothing
             Try
-                dr = cls.getData("select Appraisal from AppraisalRecomment where Employee_Id = '" + Replace(cmbEmpID1.Text, "'", "''") + "'")
+                dr = cls.getData("select Appraisal from AppraisalRecomment where Employee_Id = '" + Replace(cmbEmpID1.Text, "'", "''") + "' and SubmittedTo = '" + Replace(tempvalue, "'", "''") + "'")
                 While dr.Read
                     ' If several rows match, the last one wins. If none match, the previous text
                     ' stays.
@@ -147,7 +147,7 @@ Public Class frmJobChange
             cmbEmpID1.Focus()
         Else
             Dim cls As New Class1
-            cls.updateData("update AppraisalRecomment set SubmittedTo = 'Rejected' where Employee_Id = '" + Replace(cmbEmpID1.Text, "'", "''") + "'")
+            cls.updateData("update AppraisalRecomment set SubmittedTo = 'Rejected' where Employee_Id = '" + Replace(cmbEmpID1.Text, "'", "''") + "' and SubmittedTo = '" + Replace(tempvalue, "'", "''") + "'")
             MessageBox.Show("Job Change Rejected For Employee With ID " + cmbEmpID1.Text, "HRMS", MessageBoxButtons.OK, MessageBoxIcon.Information)
             cmbEmpID1.SelectedIndex = -1
         End If
@@ -159,7 +159,7 @@ Public Class frmJobChange
             cmbEmpID1.Focus()
         Else
             Dim cls As New Class1
-            cls.updateData("update AppraisalRecomment set SubmittedTo = 'Approved' where Employee_Id = '" + Replace(cmbEmpID1.Text, "'", "''") + "'")
+            cls.updateData("update AppraisalRecomment set SubmittedTo = 'Approved' where Employee_Id = '" + Replace(cmbEmpID1.Text, "'", "''") + "' and SubmittedTo = '" + Replace(tempvalue, "'", "''") + "'")
             ' The profession comes from txtAppraisal as it stands when the button is clicked. The
             ' user can edit that box, so it may differ from the stored recommendation.
             cls.updateData("update UserC set Profession = '" + Replace(txtAppraisal.Text, "'", "''") + "' where User_ID = '" + Replace(cmbEmpID1.Text, "'", "''") + "'")
