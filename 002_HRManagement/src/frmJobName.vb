@@ -83,8 +83,12 @@ Public Class frmJobName
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         If bm.Position >= 0 Then
-            bm.RemoveAt(bm.Position)
-            sda.Update(ds, "Jobs")
+            Try
+                bm.RemoveAt(bm.Position)
+                sda.Update(ds, "Jobs")
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Try
         End If
     End Sub
 
@@ -105,7 +109,9 @@ Public Class frmJobName
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            dr.Close()
+            If dr IsNot Nothing Then
+                dr.Close()
+            End If
         End Try
         conn.Close()
     End Sub
