@@ -55,7 +55,7 @@ Public Class frmPerformanceReportingDetails
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Finally
-                dtr.Close()
+                If dtr IsNot Nothing Then dtr.Close()
                 ClassLibrary1.Class1.conn.Close()
             End Try
         Catch ex As Exception
@@ -66,20 +66,18 @@ Public Class frmPerformanceReportingDetails
     Private Sub cmbEmpID_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbEmpID.SelectedIndexChanged
         If cmbEmpID.SelectedIndex <> -1 Then
             Try
-                Dim dtr As OleDb.OleDbDataReader
-                Dim c As New ClassLibrary1.Class1
                 Try
-                    dtr = c.getData("select distinct Date from PerformanceReportingDetails")
+                    Dim dta As New OleDb.OleDbDataAdapter("select distinct Date from PerformanceReportingDetails where Employee_Id = ?", Conn)
+                    dta.SelectCommand.Parameters.AddWithValue("@Employee_Id", Me.cmbEmpID.Text)
+                    Dim dtt As New DataTable
+                    dta.Fill(dtt)
                     ' Cleared first so picking another employee does not append the dates again.
                     Me.cmbDate.Items.Clear()
-                    While dtr.Read
-                        Me.cmbDate.Items.Add(Convert.ToDateTime((dtr(0))).ToShortDateString)
-                    End While
+                    For Each row As DataRow In dtt.Rows
+                        Me.cmbDate.Items.Add(Convert.ToDateTime((row(0))).ToShortDateString)
+                    Next
                 Catch ex As Exception
                     MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Finally
-                    dtr.Close()
-                    ClassLibrary1.Class1.conn.Close()
                 End Try
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
