@@ -162,7 +162,7 @@ Public Class frmRecommentation
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error")
         Finally
-            rdr.Close()
+            If rdr IsNot Nothing Then rdr.Close()
             Conn.Close()
             ClassLibrary1.Class1.conn.Close()
         End Try
@@ -184,7 +184,7 @@ Public Class frmRecommentation
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Error")
             Finally
-                rdr.Close()
+                If rdr IsNot Nothing Then rdr.Close()
                 Conn.Close()
                 ClassLibrary1.Class1.conn.Close()
             End Try
