@@ -267,6 +267,12 @@ Public Class ExistingFormsTests
     <Fact>
     Public Sub AdminDocumentApprovesRequest()
         Try
+            ' Approve or Reject before a request is chosen does nothing.
+            Using unchosen As New HRManagement.AdminDocument
+                unchosen.Show()
+                unchosen.Button1.PerformClick()
+                unchosen.Button2.PerformClick()
+            End Using
             Using dlg As New Dialogs, f = OpenAdminDocument("Submitted For Dept_Head Approval")
                 Assert.Equal({"T_forms_Dept", "Clerk", "Test Employee"}, {f.Label6.Text, f.Label8.Text, f.Label3.Text})
                 f.Button1.PerformClick()

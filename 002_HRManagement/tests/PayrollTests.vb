@@ -32,15 +32,20 @@ Public Class PayrollTests
     Public Sub SelectedEmployeeFillsNameAndEarnings()
         Try
             AddEmployee("T_Payroll_1", "3000", "1000", "200", "100", "50")
+            AddEmployee("T_Payroll_2", "1", "1", "1", "1", "1")
+            Db.Exec("delete from Earning where User_ID = ?", "T_Payroll_2")
             Using dlg As New Dialogs, f As New HRManagement.SalaryProcessing
                 f.Show()
                 f.ComboBox1.SelectedItem = "T_Payroll_1"
                 Assert.Equal({"Name T_Payroll_1", "Accounts", "Clerk", "Main"}, {f.TextBox1.Text, f.TextBox2.Text, f.TextBox3.Text, f.TextBox45.Text})
                 Assert.Equal({"3000", "1000", "200", "100", "50"}, {f.TextBox4.Text, f.TextBox5.Text, f.TextBox6.Text, f.TextBox7.Text, f.TextBox8.Text})
+                ' An employee with no Earning row shows no amounts, not the previous employee's.
+                f.ComboBox1.SelectedItem = "T_Payroll_2"
+                Assert.Equal({"Name T_Payroll_2", "", "", "", "", ""}, {f.TextBox1.Text, f.TextBox4.Text, f.TextBox5.Text, f.TextBox6.Text, f.TextBox7.Text, f.TextBox8.Text})
                 Assert.Empty(dlg.Messages)
             End Using
         Finally
-            Remove("T_Payroll_1")
+            Remove("T_Payroll_1", "T_Payroll_2")
         End Try
     End Sub
 
@@ -136,10 +141,13 @@ Public Class PayrollTests
         Try
             AddEmployee("T_Payroll_1", "3000", "1000", "300", "150", "60")
             AddEmployee("T_Payroll_2", "1500", "500", "150", "90", "30")
+            AddEmployee("T_Payroll_3", "1000.5", "", "200.25", "0", "0")
+            Db.Exec("update Earning set Housing = NULL where User_ID = ?", "T_Payroll_3")
+            AddEmployee("T_Payroll_4", "900", "500", "0", "0", "0")
             Using dlg As New Dialogs, f As New HRManagement.Salary_Processing
                 f.Show()
                 ' Days P, LWOP, LWP, SL, AL, H: paid days leave out LWOP and AL.
-                Dim days As New Dictionary(Of String, Integer()) From {{"T_Payroll_1", {26, 2, 0, 1, 0, 1}}, {"T_Payroll_2", {20, 0, 2, 0, 4, 4}}}
+                Dim days As New Dictionary(Of String, Integer()) From {{"T_Payroll_1", {26, 2, 0, 1, 0, 1}}, {"T_Payroll_2", {20, 0, 2, 0, 4, 4}}, {"T_Payroll_3", {30, 0, 0, 0, 0, 0}}, {"T_Payroll_4", {0, 0, 0, 0, 0, 0}}}
                 Dim rowOf As New Dictionary(Of String, Integer)
                 For i = 0 To f.DataGridView2.Rows.Count - 1
                     Dim id = CStr(f.DataGridView2.Item(0, i).Value)
@@ -159,11 +167,15 @@ Public Class PayrollTests
                 Assert.Equal({2800.0, 1000, 280, 140, 56, 4276}, got("T_Payroll_1"))
                 ' 30 days, 26 paid.
                 Assert.Equal({1300.0, 500, 130, 78, 26, 2034}, got("T_Payroll_2"))
+                ' Cents are kept, and an empty Housing adds nothing.
+                Assert.Equal(1200.75, Math.Round(Convert.ToDouble(f.DataGridView3.Item(6, rowOf("T_Payroll_3")).Value), 2))
+                ' No days: nothing prorated is paid.
+                Assert.Equal({0.0, 500, 0, 0, 0, 500}, got("T_Payroll_4"))
                 Assert.Equal(100.0, Convert.ToDouble(f.DataGridView4.Item(5, rowOf("T_Payroll_1")).Value))
                 Assert.Empty(dlg.Messages)
             End Using
         Finally
-            Remove("T_Payroll_1", "T_Payroll_2")
+            Remove("T_Payroll_1", "T_Payroll_2", "T_Payroll_3", "T_Payroll_4")
         End Try
     End Sub
 

@@ -66,13 +66,15 @@ Public Class ReportTests
     <Fact>
     Public Sub PerformanceReportShowsTheEmployeesRowsOfTheDate()
         Dim d1 = New Date(1991, 7, 15).ToShortDateString, d2 = New Date(1991, 7, 16).ToShortDateString
-        Db.Exec("insert into PerformanceReportingDetails values (?,?,'j1',1), (?,?,'j2',2), (?,?,'j3',3)", E1, d1, E1, d2, E2, d1)
+        Dim d3 = New Date(1991, 7, 17).ToShortDateString
+        Db.Exec("insert into PerformanceReportingDetails values (?,?,'j1',1), (?,?,'j2',2), (?,?,'j3',3), (?,?,'j4',4)", E1, d1, E1, d2, E2, d1, E2, d3)
         Try
             Using dlg As New Dialogs, f As New HRManagement.frmPerformanceReportingDetails
                 f.Show()
                 f.btnShow.PerformClick()
                 f.cmbEmpID.SelectedItem = E1
                 f.btnShow.PerformClick()
+                Assert.Equal({d1, d2}, f.cmbDate.Items.Cast(Of String)().OrderBy(Function(d) CDate(d)).ToArray())
                 f.cmbDate.SelectedItem = d1
                 f.btnShow.PerformClick()
                 Assert.Equal({"Please Select Employee ID", "Please Select Date"}, dlg.Messages.ToArray())
