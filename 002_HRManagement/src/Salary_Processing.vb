@@ -73,7 +73,7 @@ Public Class Salary_Processing
         Conn.Close()
 
         For i As Integer = 0 To DataGridView2.Rows.Count - 1
-            ' These defaults give n = 14 and f = 14, so earnings stay unprorated until days are
+            ' These defaults give 14 days, all paid, so earnings stay unprorated until days are
             ' edited.
             DataGridView2.Item(1, i).Value = 10
             DataGridView2.Item(2, i).Value = 0
@@ -94,38 +94,38 @@ Public Class Salary_Processing
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim i, f, g, h, j, k, l, m, n As Integer
-        Dim a, b, c, d, xb, xc, xd, xf As Double
+        Dim i, paidDays, present, leaveWithoutPay, leaveWithPay, annualLeave, holidays, sickLeave, totalDays As Integer
+        Dim transport, fuel, basic, other, paidBasic, paidTransport, paidFuel, paidOther As Double
 
         ' Each row is matched by index across all four grids, not by User_ID. Edited day counts go
         ' through CInt, which rounds to even, so 2.5 becomes 2.
         For i = 0 To DataGridView2.Rows.Count - 1
-            g = CInt(DataGridView2.Item(1, i).Value)
-            h = CInt(DataGridView2.Item(2, i).Value)
-            j = CInt(DataGridView2.Item(3, i).Value)
-            m = CInt(DataGridView2.Item(4, i).Value)
-            k = CInt(DataGridView2.Item(5, i).Value)
-            l = CInt(DataGridView2.Item(6, i).Value)
-            ' Total days n counts every column. Paid days f leaves out LWOP and AL.
-            n = g + h + j + m + k + l
-            f = g + j + m + l
+            present = CInt(DataGridView2.Item(1, i).Value)
+            leaveWithoutPay = CInt(DataGridView2.Item(2, i).Value)
+            leaveWithPay = CInt(DataGridView2.Item(3, i).Value)
+            sickLeave = CInt(DataGridView2.Item(4, i).Value)
+            annualLeave = CInt(DataGridView2.Item(5, i).Value)
+            holidays = CInt(DataGridView2.Item(6, i).Value)
+            ' Total days count every column. Paid days leave out LWOP and AL.
+            totalDays = present + leaveWithoutPay + leaveWithPay + sickLeave + annualLeave + holidays
+            paidDays = present + leaveWithPay + sickLeave + holidays
 
             ' Housing is not read here. DataGridView3 keeps the loaded Housing and adds it to the
             ' total unprorated. CDbl throws if an amount is DBNull.
-            c = CDbl(DataGridView1.Item(1, i).Value)
-            a = CDbl(DataGridView1.Item(3, i).Value)
-            b = CDbl(DataGridView1.Item(4, i).Value)
-            d = CDbl(DataGridView1.Item(5, i).Value)
-            ' When n = 0 the prorated amounts are 0. Example: Basic 3000, n = 30, f = 28 gives
+            basic = CDbl(DataGridView1.Item(1, i).Value)
+            transport = CDbl(DataGridView1.Item(3, i).Value)
+            fuel = CDbl(DataGridView1.Item(4, i).Value)
+            other = CDbl(DataGridView1.Item(5, i).Value)
+            ' With no days the prorated amounts are 0. Example: Basic 3000, 30 days, 28 paid gives
             ' 3000 / 30 * 28 = 2800.
-            xb = If(n = 0, 0.0, (c / n) * f)
-            xc = If(n = 0, 0.0, (a / n) * f)
-            xd = If(n = 0, 0.0, (b / n) * f)
-            xf = If(n = 0, 0.0, (d / n) * f)
-            DataGridView3.Item(1, i).Value = xb.ToString
-            DataGridView3.Item(3, i).Value = xc.ToString
-            DataGridView3.Item(4, i).Value = xd.ToString
-            DataGridView3.Item(5, i).Value = xf.ToString
+            paidBasic = If(totalDays = 0, 0.0, (basic / totalDays) * paidDays)
+            paidTransport = If(totalDays = 0, 0.0, (transport / totalDays) * paidDays)
+            paidFuel = If(totalDays = 0, 0.0, (fuel / totalDays) * paidDays)
+            paidOther = If(totalDays = 0, 0.0, (other / totalDays) * paidDays)
+            DataGridView3.Item(1, i).Value = paidBasic.ToString
+            DataGridView3.Item(3, i).Value = paidTransport.ToString
+            DataGridView3.Item(4, i).Value = paidFuel.ToString
+            DataGridView3.Item(5, i).Value = paidOther.ToString
             ' The prorated values are stored as strings and parsed back with the current culture
             ' before summing.
             DataGridView3.Item(6, i).Value = Convert.ToDouble(DataGridView3.Item(1, i).Value) + If(IsDBNull(DataGridView3.Item(2, i).Value), 0.0, Convert.ToDouble(DataGridView3.Item(2, i).Value)) + Convert.ToDouble(DataGridView3.Item(3, i).Value) + Convert.ToDouble(DataGridView3.Item(4, i).Value) + Convert.ToDouble(DataGridView3.Item(5, i).Value)
