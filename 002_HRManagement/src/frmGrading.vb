@@ -78,7 +78,6 @@ Public Class frmGrading
         Dim dr As DataRow, dTable As DataTable
         dTable = ds.Tables("Grading")
         ' The values must follow that same column order.
-        dr = Nothing
         Try
             dr = dTable.Rows.Add(New Object() {txtGrading.Text, cmbFrom.Value, cmbTo.Value})
             sda.Update(ds, "Grading")
