@@ -66,19 +66,15 @@ Public Class frmPerformanceReportingDetails
     Private Sub cmbEmpID_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbEmpID.SelectedIndexChanged
         If cmbEmpID.SelectedIndex <> -1 Then
             Try
-                Try
-                    Dim dta As New OleDb.OleDbDataAdapter("select distinct Date from PerformanceReportingDetails where Employee_Id = ?", Conn)
-                    dta.SelectCommand.Parameters.AddWithValue("@Employee_Id", Me.cmbEmpID.Text)
-                    Dim dtt As New DataTable
-                    dta.Fill(dtt)
-                    ' Cleared first so picking another employee does not append the dates again.
-                    Me.cmbDate.Items.Clear()
-                    For Each row As DataRow In dtt.Rows
-                        Me.cmbDate.Items.Add(Convert.ToDateTime((row(0))).ToShortDateString)
-                    Next
-                Catch ex As Exception
-                    MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                End Try
+                Dim dta As New OleDb.OleDbDataAdapter("select distinct Date from PerformanceReportingDetails where Employee_Id = ?", Conn)
+                dta.SelectCommand.Parameters.AddWithValue("@Employee_Id", Me.cmbEmpID.Text)
+                Dim dtt As New DataTable
+                dta.Fill(dtt)
+                ' Cleared first so picking another employee does not append the dates again.
+                Me.cmbDate.Items.Clear()
+                For Each row As DataRow In dtt.Rows
+                    Me.cmbDate.Items.Add(Convert.ToDateTime((row(0))).ToShortDateString)
+                Next
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
