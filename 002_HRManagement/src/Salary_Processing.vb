@@ -118,10 +118,11 @@ Public Class Salary_Processing
             other = CDbl(DataGridView1.Item(5, i).Value)
             ' With no days the prorated amounts are 0. Example: Basic 3000, 30 days, 28 paid gives
             ' 3000 / 30 * 28 = 2800.
-            paidBasic = If(totalDays = 0, 0.0, (basic / totalDays) * paidDays)
-            paidTransport = If(totalDays = 0, 0.0, (transport / totalDays) * paidDays)
-            paidFuel = If(totalDays = 0, 0.0, (fuel / totalDays) * paidDays)
-            paidOther = If(totalDays = 0, 0.0, (other / totalDays) * paidDays)
+            Dim prorate = Function(amount As Double) If(totalDays = 0, 0.0, (amount / totalDays) * paidDays)
+            paidBasic = prorate(basic)
+            paidTransport = prorate(transport)
+            paidFuel = prorate(fuel)
+            paidOther = prorate(other)
             DataGridView3.Item(1, i).Value = paidBasic.ToString
             DataGridView3.Item(3, i).Value = paidTransport.ToString
             DataGridView3.Item(4, i).Value = paidFuel.ToString
