@@ -34,6 +34,8 @@ Public Class UserTests
                 f.TextBox1.Text = "T_User_1"
                 f.TextBox2.Text = "First Tester"
                 f.ComboBox1.SelectedItem = "Working"
+                Assert.Empty({"Dominican Republic", "New Zealand", "South Korea", "Kuwait"}.Except(f.ComboBox6.Items.Cast(Of String)))
+                f.ComboBox6.SelectedItem = "New Zealand"
                 f.txtTimes.Text = "2"
                 f.Button8.PerformClick()
                 Pick(f.cmbDocType, "T_User_Passport")
@@ -70,6 +72,7 @@ Public Class UserTests
                 Assert.Equal(2, d.Rows.Count)
                 Assert.Equal({"T_User_1", "First Tester", "T_User_Passport", "P1", f.DtIssu.Text, "With HR"}, d.Rows(0).ItemArray.Select(Function(v) Convert.ToString(v)).ToArray())
                 Assert.Equal("P3", d.Rows(1)(3))
+                Assert.Equal("New Zealand", Db.Rows("select Nationality from UserC where User_ID = 'T_User_1'").Rows(0)(0))
             End Using
         Finally
             Cleanup()
