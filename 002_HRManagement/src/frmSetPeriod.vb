@@ -16,11 +16,20 @@ Public Class frmSetPeriod
                 txtPeriod.Focus()
                 txtPeriod.SelectAll()
             Else
-                Dim obj As New Class1
-                ' The period table holds one row: the old value is deleted before the new one is
-                ' inserted. If the insert fails, no row remains.
-                obj.deleteData("delete from period")
-                obj.insertData("insert into period values(" & txtPeriod.Text & ")")
+                ' The period table holds one row: the old value is deleted and the new one inserted
+                ' in one transaction, so if the insert fails the old row remains.
+                If Class1.conn.State = ConnectionState.Open Then Class1.conn.Close()
+                Class1.conn.Open()
+                Try
+                    Dim tr = Class1.conn.BeginTransaction()
+                    Dim cmd As New OleDb.OleDbCommand("delete from period", Class1.conn) With {.Transaction = tr}
+                    cmd.ExecuteNonQuery()
+                    cmd = New OleDb.OleDbCommand("insert into period values(" & txtPeriod.Text & ")", Class1.conn) With {.Transaction = tr}
+                    cmd.ExecuteNonQuery()
+                    tr.Commit()
+                Finally
+                    Class1.conn.Close()
+                End Try
                 txtPeriod.Text = ""
                 Me.Close()
             End If

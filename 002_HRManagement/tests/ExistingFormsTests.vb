@@ -69,6 +69,13 @@ Public Class ExistingFormsTests
                 Assert.Empty(dlg.Messages)
                 Assert.True(f.IsDisposed)
             End Using
+            ' A failed insert keeps the old period.
+            Using dlg As New Dialogs, f As New HRManagement.frmSetPeriod
+                f.Show()
+                f.txtPeriod.Text = "1,000"
+                f.btnSubmit.PerformClick()
+                Assert.Single(dlg.Messages)
+            End Using
             Assert.Equal({7.0}, Db.Rows("select * from period").Rows.Cast(Of DataRow)().Select(Function(r) CDbl(r(0))).ToArray())
         Finally
             Db.Exec("delete from period")
